@@ -1,0 +1,6 @@
+Partial Class PktDBRadioDataSet
+    Partial Class TabAreaDataTable
+
+    End Class
+
+End Class

@@ -1,0 +1,57 @@
+Partial Class formBasePkt
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents cbInputSwitch1 As System.Windows.Forms.ComboBox
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents txtSurvival As System.Windows.Forms.TextBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents cbInputManLock As System.Windows.Forms.ComboBox
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents cbInputManGround As System.Windows.Forms.ComboBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents cbInputSwitch3 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtNote As System.Windows.Forms.TextBox
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents cbInputTest As System.Windows.Forms.ComboBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents gbPasso As System.Windows.Forms.GroupBox
+    Friend WithEvents rb125 As System.Windows.Forms.RadioButton
+    Friend WithEvents rb25 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabControl2 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents pnlProduct1 As System.Windows.Forms.Panel
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents txtMaxBusy869 As System.Windows.Forms.TextBox
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents txtGreenOffservice As System.Windows.Forms.TextBox
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents txtCheckDuty869 As System.Windows.Forms.TextBox
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents txtToggleP2P3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents txtFilterSmall As System.Windows.Forms.TextBox
+    Friend WithEvents txtGreenToggleP2P3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents txtTimeReboot As System.Windows.Forms.TextBox
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents txtDoubleClickTime As System.Windows.Forms.TextBox
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents txtFliccker As System.Windows.Forms.TextBox
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents txtGreenOnToggleP2P3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents txtGreenOffToggleP2P3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtCalibraFRC As System.Windows.Forms.TextBox
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As Label
+    Friend WithEvents txtRedOnPreAll As TextBox
+    Friend WithEvents Label38 As Label
+    Friend WithEvents txtGreenONservice As TextBox
+    Friend WithEvents Label39 As Label
+    Friend WithEvents txtRedOffPreAll As TextBox
+    Friend WithEvents Label40 As Label
+End Class
