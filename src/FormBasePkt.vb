@@ -20,6 +20,7 @@ Partial Public Class formBasePkt
 #Region "Variabili standard"
 
     Public Const Password As String = "admin"
+    Private Const oneSecond As Integer = 1000
 
 #End Region
 

@@ -5,7 +5,7 @@ Imports System.Globalization
 Partial Public Class formBasePkt
     Inherits System.Windows.Forms.Form
 
-    Public Sub GetPar_Event(ByVal v1 As String, ByVal v2 As UInt32, ByVal v3 As String, ByVal v4 As String, ByVal v5 As Integer, ByVal v6 As String, ByVal v7 As String, ByVal v8 As UInt32, ByVal v9 As Boolean, ByVal v10 As Boolean, ByVal v11 As Boolean, v12 As String) Handles evDB.evParamAvailable, evDB.evAreaAvailable
+    Public Sub GetPar_Event(ByVal v1 As String, ByVal v2 As UInt32, ByVal v3 As String, ByVal v4 As String, ByVal v5 As Integer, ByVal v6 As String, ByVal v7 As String, ByVal v8 As UInt32, ByVal v9 As Boolean, ByVal v10 As Boolean, ByVal v11 As Boolean, v12 As String) Handles evDB.evAreaAvailable
         Dim t As Boolean = True
         Dim ch As Boolean = False
 
@@ -166,7 +166,7 @@ Partial Public Class formBasePkt
 
 
             ReDim buf(buf1.Length - 1)
-            DefaultStringToByte(buf1, buf)
+            Mix.DefaultStringToByte(buf1, buf)
 
             If Not evMonitor.IsDisposed Then
                 RaiseEvent WriteRequest(ActionCOM.Append, buf, False, True, False)
@@ -633,6 +633,82 @@ Partial Public Class formBasePkt
         TimerWrParam.Interval = 2 * oneSecond
         TimerWrParam.Enabled = True
         AddHandler TimerWrParam.Elapsed, AddressOf TimerWrParam_Elapsed
+    End Sub
+
+    ''' <summary>
+    ''' "Leggi Parametri": asks the pocket for its parameters and waits until DataFromLocal (case
+    ''' 2) or the read timer ends the request, so a caller such as btnReadEeprom_Click finds the
+    ''' pocket connected when it returns.
+    ''' </summary>
+    Private Sub btnSync_Click(sender As Object, e As EventArgs) Handles btnSync.Click, btnRead.Click
+        Dim retval As Boolean
+
+        retval = CommCheck()
+        If Not retval Then
+            DisableUpload()
+            Exit Sub
+        End If
+
+        ReadOK = False
+        readDone = False
+        Dim rwp As ReadWriteData = New ReadWriteData
+        nDataTx = 0
+        retval = rwp.ReadParameters(downloadedPar, TxBuf, nDataTx, "PARA")
+        lbl_Warning.Text = "Richiesta di lettura parametri"
+        caseStatusIO = StatusIO.waitparam
+        SerialPortLocal.WriteToComPort(TxBuf, nDataTx)
+        TimerTORead.Interval = oneSecond * 2
+        TimerTORead.Enabled = True
+        AddHandler TimerTORead.Elapsed, AddressOf TimerTORead_Elapsed
+        Do While caseStatusIO = StatusIO.waitparam
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
+    ''' <summary>
+    ''' Runs on a System.Timers thread when a read got no reply in time.
+    ''' </summary>
+    Private Sub TimerTORead_Elapsed(sender As Object, e As System.Timers.ElapsedEventArgs)
+        RemoveHandler TimerTORead.Elapsed, AddressOf TimerTORead_Elapsed
+        TimerTORead.Enabled = False
+        If Not readDone Then
+            WrWarn("NESSUNA RISPOSTA DAL POCKET!" & vbCrLf & "Controllare il collegamento e riprovare.")
+            caseStatusIO = StatusIO.null
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Runs on a System.Timers thread when a write got no acknowledgement in time.
+    ''' </summary>
+    Private Sub TimerWrParam_Elapsed(sender As Object, e As System.Timers.ElapsedEventArgs)
+        RemoveHandler TimerWrParam.Elapsed, AddressOf TimerWrParam_Elapsed
+        TimerWrParam.Enabled = False
+        If Not writeDone Then
+            WrWarn("NESSUNA CONFERMA DAL POCKET!" & vbCrLf & "Scrittura non eseguita, riprovare.")
+            caseStatusIO = StatusIO.null
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The write buttons stay off until a pocket has answered.
+    ''' </summary>
+    Private Sub EnableUpload()
+        If Me.InvokeRequired Then
+            Me.Invoke(New Enab(AddressOf EnableUpload))
+        Else
+            btnWrite.Enabled = True
+            btnWriteEeprom.Enabled = True
+        End If
+    End Sub
+
+    Private Sub DisableUpload()
+        If Me.InvokeRequired Then
+            Me.Invoke(New Enab(AddressOf DisableUpload))
+        Else
+            btnWrite.Enabled = False
+            btnWriteEeprom.Enabled = False
+        End If
     End Sub
 
     Private Sub btnOriginal_Click(sender As Object, e As EventArgs) Handles btnOriginal.Click

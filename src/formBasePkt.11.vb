@@ -32,7 +32,7 @@ Partial Public Class formBasePkt
     Public Delegate Sub WrLblAll(ByVal mobj As Label, ByVal msg As String)
     Public Delegate Sub Enab()
     Public Delegate Sub EnDisPnl(ByVal pnl As Panel, ByVal TrueFalse As Boolean, ByVal mycolor As System.Drawing.Color)
-    Friend Delegate Sub WriteRequestEventHandler(ByVal action As myGlobal.ActionCOM, ByVal buf() As Byte, ByVal FirstChar As Boolean, ByVal Addtime As Boolean, ByVal mRecv As Boolean)
+    Public Delegate Sub WriteRequestEventHandler(ByVal action As myGlobal.ActionCOM, ByVal buf() As Byte, ByVal FirstChar As Boolean, ByVal Addtime As Boolean, ByVal mRecv As Boolean)
 #End Region
 
 #Region "Routine Locali sul Controllo della Radio"

@@ -728,6 +728,20 @@ Partial Public Class formBasePkt
 
     End Sub
 
+    ''' <summary>
+    ''' Every exchange with the pocket starts here: False, with a warning, when the local port is
+    ''' not open and there is no remote connection.
+    ''' </summary>
+    Private Function CommCheck() As Boolean
+        If Mix.CheckCommOpen(remote, localComOpen) Then Return True
+        WrWarn("PORTA SERIALE NON APERTA!" & vbCrLf & "Aprire la porta da COM > Seriale Locale")
+        Return False
+    End Function
+
+    Private Sub formBasePkt_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+        SavePreferences()
+    End Sub
+
     Private Sub CommInfo(ByVal action As String, ByVal formText As String, ByVal textColor As System.Drawing.Color)
 
         Dim i As Integer = 0

@@ -68,7 +68,7 @@ Partial Public Class formBasePkt
 
 
     Private Sub txtIdProduct_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtIdProduct.KeyPress
-        e.Handled = chkHex(e.KeyChar)
+        e.Handled = Mix.chkHex(e.KeyChar)
     End Sub
 
     Private Sub txtFTX2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtFTX2.Validating
@@ -968,7 +968,7 @@ Partial Public Class formBasePkt
 
 #Region "GetMsgPar"
 
-    Public Sub GetPar_Event(ByRef mystr As String) Handles evDB.evAreaAvailable, evDB.evParamAvailable
+    Public Sub GetPar_Event(ByRef mystr As String) Handles evDB.evParamAvailable
         ' Records of 1000 characters or fewer are rejected as malformed. Longer ones are converted
         ' to bytes with the system ANSI code page.
         If Len(mystr) > 1000 Then
