@@ -667,12 +667,13 @@ Partial Public Class formBasePkt
     End Sub
 
     ''' <summary>
-    ''' Runs on a System.Timers thread when a read got no reply in time.
+    ''' Runs on a System.Timers thread when a read got no reply in time (a reply that DataFromLocal
+    ''' is still handling holds LockReceive).
     ''' </summary>
     Private Sub TimerTORead_Elapsed(sender As Object, e As System.Timers.ElapsedEventArgs)
         RemoveHandler TimerTORead.Elapsed, AddressOf TimerTORead_Elapsed
         TimerTORead.Enabled = False
-        If Not readDone Then
+        If Not readDone And Not SerialPortLocal.LockReceive Then
             WrWarn("NESSUNA RISPOSTA DAL POCKET!" & vbCrLf & "Controllare il collegamento e riprovare.")
             caseStatusIO = StatusIO.null
         End If
@@ -684,7 +685,7 @@ Partial Public Class formBasePkt
     Private Sub TimerWrParam_Elapsed(sender As Object, e As System.Timers.ElapsedEventArgs)
         RemoveHandler TimerWrParam.Elapsed, AddressOf TimerWrParam_Elapsed
         TimerWrParam.Enabled = False
-        If Not writeDone Then
+        If Not writeDone And Not SerialPortLocal.LockReceive Then
             WrWarn("NESSUNA CONFERMA DAL POCKET!" & vbCrLf & "Scrittura non eseguita, riprovare.")
             caseStatusIO = StatusIO.null
         End If
@@ -709,6 +710,176 @@ Partial Public Class formBasePkt
             btnWrite.Enabled = False
             btnWriteEeprom.Enabled = False
         End If
+    End Sub
+
+    ''' <summary>
+    ''' "Scrivi Parametri": the values on the tabs go into changedPar with InitTabPage's conversions
+    ''' reversed; what the screen does not show stays as it was read into downloadedPar.
+    ''' </summary>
+    Private Sub btnWrite_Click(sender As Object, e As EventArgs) Handles btnWrite.Click
+        Dim rwd As New ReadWriteData
+        Dim v As UInteger
+        Dim i As Integer
+
+        If Not CommCheck() Then
+            DisableUpload()
+            Exit Sub
+        End If
+        If CancelTab Then
+            lbl_Warning.Text = "SCRITTURA NON ESEGUITA." & vbCrLf & "Correggere i valori in errore!"
+            Exit Sub
+        End If
+
+        nDataTx = 0
+        rwd.WriteParameters(downloadedPar, TxBuf, nDataTx)
+        changedPar = New Parametri
+        CopyInMyClass(TxBuf, changedPar, 18)
+        Try
+            With changedPar
+                .MODEL = [Enum].Parse(GetType(myGlobal.Model), cbModel.Text.Substring(0, 10).Replace("-", ""))
+                .NUMEROPULSANTI = CUShort(txtInputNumber.Text)
+                .NUMSERIE = CUInt(txtSerialProduct.Text)
+                .CODICE = CUInt(txtCode.Text)
+                .DATAPROD = txtDataProduct.Text
+                .IDENT = Convert.ToUInt32(txtIdProduct.Text, 16)
+                If CreateInteger(txtFTX1.Text, v) Then .FREQUENZATX_CH1 = v
+                If CreateInteger(txtFTX2.Text, v) Then .FREQUENZATX_CH2 = v
+                .TEMPOALZO_1 = CUShort(txtPreTime1.Text) \ .TICK
+                .NUMERORETRY = CUShort(txtRetryMsg.Text)
+                .TEMPOTRARETRY = CUShort(CInt(txtWaitRepeate.Text) * 1000 \ .TICK)
+                .CODICEREP = CUShort(txtCodeRep.Text)
+                .PROTOCOLLO = cbProtocol.SelectedIndex
+                If (.PROTOCOLLO = myGlobal.Proto.EosxArea) Or (.PROTOCOLLO = myGlobal.Proto.EosxPP) Then
+                    .CODICERETE = CUInt(txtAreaCode.Text)
+                Else
+                    .CODICERETE = CUInt(txtCodeRete.Text)
+                End If
+
+                .PULSANDMODE = myGlobal.ModePulse.NOTEALTE
+                If rbNoteBasse.Checked Then .PULSANDMODE = myGlobal.ModePulse.NOTEBASSE
+                If rbBasseAlte.Checked Then .PULSANDMODE = myGlobal.ModePulse.NOTEALTERNE
+                If rbIndipendente.Checked Then .PULSANDMODE += myGlobal.ModePulse.DUEPULSANTI
+                If rbVivo.Checked Then .PULSANDMODE += myGlobal.ModePulse.RIARMOVITA
+
+                .BANDA_DELTA1 = cbBanda.SelectedIndex
+                If rb125.Checked Then .BANDA_DELTA1 += myGlobal.Banda.D125KHz
+                If rb25.Checked Then .BANDA_DELTA1 += myGlobal.Banda.D25KHz
+                If rb50.Checked Then .BANDA_DELTA1 += myGlobal.Banda.D50KHz
+                .DEVIAZIONE = CUShort(txtDevia.Text)
+                .VELOCITA = CUShort(txtSpeed.Text)
+                .POTENZATX_CH1 = {10, 50, 100}(cbPower.SelectedIndex)
+                .TONO_CANALE1 = cbTone.SelectedIndex
+                .TEMPOPREALLARME = CUInt(txtPreAlarm.Text)
+
+                ' The bits with a box on the screen are taken from it; the others stay as read.
+                Dim flags() As Object = {rbManGround, myGlobal.mkBitMapFlag1.mkUomoATerra, rbManLock, myGlobal.mkBitMapFlag1.mkUomoImmobile, _
+                    chkTapTap, myGlobal.mkBitMapFlag1.mktapTap, chkEnabDisab, myGlobal.mkBitMapFlag1.mkEnabDisab, _
+                    chkVibraCall, myGlobal.mkBitMapFlag1.mkVibraCall, chkWithBeep, myGlobal.mkBitMapFlag1.mkBeepFeed, _
+                    chkRiserva, myGlobal.mkBitMapFlag1.mkRiserva, chkToggle23, myGlobal.mkBitMapFlag1.mkToggleP2P3, _
+                    chkFeedToggle, myGlobal.mkBitMapFlag1.mkBeepFeedToggle, chkToutBuzzer, myGlobal.mkBitMapFlag1.mkBeepTimeOut, _
+                    chkToutVibra, myGlobal.mkBitMapFlag1.mkVibraTimeOut, chkMove, myGlobal.mkBitMapFlag1.mkRicaricaForMove, _
+                    chkRiarmaVita, myGlobal.mkBitMapFlag1.mkRicaricaForAllPulse, chkVibraTapTap, myGlobal.mkBitMapFlag1.mkVibraAfterTapTAp, _
+                    chkStopControl, myGlobal.mkBitMapFlag1.mkDisabUatIfCable, chkPositionBeep, myGlobal.mkBitMapFlag1.mkBeepForTimeOutAngle, _
+                    chkFlickNormal, myGlobal.mkBitMapFlag1.mkLedOnNormalita, chkLampOn, myGlobal.mkBitMapFlag1.mkLedOnPreallarme}
+                For i = 0 To flags.Length - 1 Step 2
+                    .BITMAPFLAG = .BITMAPFLAG And Not CUInt(flags(i + 1))
+                    If flags(i).Checked And Not (chkNoLed.Checked And (flags(i) Is chkFlickNormal Or flags(i) Is chkLampOn)) Then
+                        .BITMAPFLAG = .BITMAPFLAG Or CUInt(flags(i + 1))
+                    End If
+                Next
+                .FLICK = CUShort(txtFliccker.Text) \ .TICK100
+                If chkNoLed.Checked Then .FLICK = 0
+
+                .ALLERTA = CUShort(txtAllerta.Text)
+                .INTENSITA = CUShort(txtIntensita.Text)
+                .VOLUME = CUShort(txtVolume.Text)
+                .TEMPOVIBRACALL = CUShort(txtTimeVibra.Text) \ .TICK100
+                .TEMPOCODA = CUShort(txtCoda.Text) \ .TICK
+                .FREQBEEP = CUShort(txtFreqNota.Text)
+                .PKTARIPOSO = 0
+                If rbHor.Checked Then .PKTARIPOSO = 1
+                If rbDown.Checked Then .PKTARIPOSO = 2
+                .ANGOLO = CUShort(txtAngle.Text)
+                .TEMPOINCLINATO = CUShort(txtTimeInclination.Text)
+                .TEMPOIMMOBILE = CUShort(txtTimeLock.Text)
+                .WINDOWTIPTAP = CUShort(CInt(txtWindowTapTap.Text) * 1000 \ .TICK100)
+                .NUMEROTIPTAP = CUShort(txtNumberTapTap.Text)
+                .MAXTIPTAP = CUShort(txtMaxColpi.Text)
+                .PAUSATIPTAP = CUShort(CInt(txtPausaTap.Text) * 1000 \ .TICK100)
+                .NUMBEEPFEED = CUShort(txtNumberBeep.Text)
+                .WINDOWBEEP = CUShort(txtBeepOn.Text) \ .TICK
+
+                Dim mappa() As ComboBox = {cbInputSwitch1, cbInputSwitch2, cbInputSwitch3, cbInputSwitch4, cbInputManGround, cbInputManLock, Nothing, cbInputLowBatt, cbInputTest}
+                Dim stati() As ComboBox = {cbInp1, cbInp2, cbInp3, cbInp4, cbInp5, cbInp6, cbInp7, cbInp8, cbInp9}
+                Dim statiOn() As ComboBox = {cbStOn1, cbStOn2, cbStOn3, cbStOn4, cbStOn5, cbStOn6, cbStOn7, cbStOn8, cbStOn9}
+                Dim ton() As TextBox = {txtTon1, txtTon2, txtTon3, txtTon4, txtTon5, txtTon6, txtTon7, txtTon8, txtTon9}
+                Dim toff() As TextBox = {txtToff1, txtToff2, txtToff3, txtToff4, txtToff5, txtToff6, txtToff7, txtToff8, txtToff9}
+                Dim ids() As TextBox = {txtId1, txtId2, txtId3, txtId4, txtId5, txtId6, txtId7, txtId8, txtId9}
+                For i = 0 To 8
+                    ' Inputs 1 to 4 are shown in steps of 20.
+                    Dim scala As Integer = If(i < 4, 20, 1)
+                    If mappa(i) IsNot Nothing Then .INDICEMAPPA(i) = mappa(i).SelectedIndex
+                    .TXSTATI(i) = stati(i).SelectedIndex + statiOn(i).SelectedIndex * myGlobal.StatiDelta.StatoAperto
+                    .TEMPOFILTRAON(i) = CUInt(ton(i).Text) \ scala
+                    .TEMPOFILTRAOFF(i) = CUInt(toff(i).Text) \ scala
+                    .CODECONTACTID(i) = CUShort(ids(i).Text)
+                Next
+                .TEMPOSOPRAVVIVENZA = CUInt(txtSurvival.Text) * 60
+                .NOTEINSTALLAZIONE = txtNote.Text
+
+                .BATTERIASCARICA = CUShort(txtLowBatt.Text)
+                .BATTERIAMORTA = CUShort(txtDeadBatt.Text)
+                .BATTERIAALLERTA = CUShort(txtRicarica.Text)
+                .BATTERIARICARICA = CUShort(txtAllertaBatteria.Text)
+                .REDPULSEONPREALARM = CUShort(txtRedOnPreAll.Text) \ .TICK100
+                .REDPULSEOFFPREALARM = CUShort(txtRedOffPreAll.Text) \ .TICK100
+                .GREENONSERVICE = CUShort(txtGreenToggleP1P4.Text) \ .TICK100
+                .GREENPULSEONSERVICE = CUShort(txtGreenONservice.Text) \ .TICK100
+                .GREENPULSEOFFSERVICE = CUShort(txtGreenOffservice.Text) \ .TICK100
+                .DUTYCYCLE = CUInt(txtCheckDuty869.Text)
+                .CYCLEBUSY = CUInt(txtMaxBusy869.Text)
+                .FILTROBREVE = CUShort(txtFilterSmall.Text) \ .TICK
+                .WINDOWDOUBLE = CUShort(txtDoubleClickTime.Text) \ .TICK
+                .VALOREOSCTUNE = CUShort(txtCalibraFRC.Text)
+                .TEMPOREBOOT = CUShort(txtTimeReboot.Text)
+                .GREEN_PL2PL3 = CUShort(txtGreenToggleP2P3.Text) \ .TICK100
+                .GREENPULSEON_PL2PL3 = CUShort(txtGreenOnToggleP2P3.Text) \ .TICK100
+                .GREENPULSEOFF_PL2PL3 = CUShort(txtGreenOffToggleP2P3.Text) \ .TICK100
+                .TEMPOENABLE_PLS2PLS3 = CUShort(txtToggleP2P3.Text) \ .TICK
+                .TEMPORIPRISTINO = CUInt(txtRipristino.Text) \ .TICK
+                .TEMPOCLICKONSERVICE = CUInt(txtInService.Text) \ .TICK
+                .TEMPOENABLEMANGROUND = CUShort(txtInManGround.Text) \ .TICK
+
+                ' The 869 boxes hold the raw value as read, or "MMM,ffffff" once a channel is picked.
+                If CreateInteger(txt869_1.Text, v) Or UInteger.TryParse(txt869_1.Text, v) Then .FTXRX_1 = v
+                If CreateInteger(txt869_2.Text, v) Or UInteger.TryParse(txt869_2.Text, v) Then .FTXRX_2 = v
+                If CreateInteger(txt869_3.Text, v) Or UInteger.TryParse(txt869_3.Text, v) Then .FTXRX_3 = v
+                If CreateInteger(txt869_4.Text, v) Or UInteger.TryParse(txt869_4.Text, v) Then .FTXRX_4 = v
+                .INTERVALLOFLICK = CUShort(CInt(txtIntervallo.Text) * 1000 \ .TICK100)
+            End With
+        Catch ex As Exception
+            lbl_Warning.Text = "SCRITTURA NON ESEGUITA." & vbCrLf & "Ricontrollare i valori programmati!"
+            Exit Sub
+        End Try
+
+        lbl_Warning.Text = "Scrittura parametri in corso." & vbCrLf & "...attendere..."
+        nDataTx = 0
+        rwd.WriteParameters(changedPar, TxBuf, nDataTx)
+        WriteOK = False : writeDone = False
+        caseStatusIO = StatusIO.waitackWritePar
+        SerialPortLocal.WriteToComPort(TxBuf, nDataTx)
+        TimerWrParam.Interval = 2 * oneSecond
+        TimerWrParam.Enabled = True
+        AddHandler TimerWrParam.Elapsed, AddressOf TimerWrParam_Elapsed
+    End Sub
+
+    ''' <summary>
+    ''' "Annulla": back to the values last read from the pocket, or to the defaults.
+    ''' </summary>
+    Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
+        If MsgBox("Tutte le nuove impostazioni saranno annullate" & vbCrLf & vbCrLf & _
+                  "Confermi?", MsgBoxStyle.YesNo, "Attenzione") = MsgBoxResult.No Then Exit Sub
+        If ReadOK Then InitTabPage(downloadedPar) Else InitTabPage(defaultPar)
     End Sub
 
     Private Sub btnOriginal_Click(sender As Object, e As EventArgs) Handles btnOriginal.Click

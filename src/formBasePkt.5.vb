@@ -208,6 +208,7 @@ Partial Public Class formBasePkt
                     ' ReadOK is then left as it was.
                     If buf.Length >= 256 Then
                         ricevuti = CopyEepromToMyObject(buf, downloadedEEPROM, 14)
+                        eepromReaded = True
                         WrWarn("Lettura eeprom completata!")
                         ReadOK = True
                     End If

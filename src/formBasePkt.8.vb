@@ -244,7 +244,7 @@ Partial Public Class formBasePkt
                             Me.cbPower.SelectedIndex = 2
                     End Select
                     'tono
-                    If ListaToni.Length - 1 <= Me.cbTone.SelectedIndex Then
+                    If ListaToni.Length - 1 >= .TONO_CANALE1 Then
                         Me.cbTone.SelectedIndex = .TONO_CANALE1
                     Else
                         Me.cbTone.SelectedIndex = 0
@@ -450,10 +450,9 @@ Partial Public Class formBasePkt
                     Me.txtInService.Text = (.TEMPOCLICKONSERVICE * .TICK).ToString
                     Me.txtInManGround.Text = (.TEMPOENABLEMANGROUND * .TICK).ToString
 
-                    If Me.cbInp1.Items.Count - 1 >= .TXSTATI(0) And myGlobal.StatiDelta.mkTxStati Then
+                    If Me.cbInp1.Items.Count - 1 >= (.TXSTATI(0) And myGlobal.StatiDelta.mkTxStati) Then
                         ' Each TXSTATI entry holds two fields split by masks: mkTxStati fills the
-                        ' cbInp combos and mkStatoOn fills the cbStOn combos. Each masked value is
-                        ' used as the index without shifting.
+                        ' cbInp combos and mkStatoOn, shifted down to its index, the cbStOn combos.
                         Me.cbInp1.SelectedIndex = .TXSTATI(0) And myGlobal.StatiDelta.mkTxStati
                         Me.cbInp2.SelectedIndex = .TXSTATI(1) And myGlobal.StatiDelta.mkTxStati
                         Me.cbInp3.SelectedIndex = .TXSTATI(2) And myGlobal.StatiDelta.mkTxStati
@@ -464,15 +463,15 @@ Partial Public Class formBasePkt
                         Me.cbInp8.SelectedIndex = .TXSTATI(7) And myGlobal.StatiDelta.mkTxStati
                         Me.cbInp9.SelectedIndex = .TXSTATI(8) And myGlobal.StatiDelta.mkTxStati
                         '
-                        Me.cbStOn1.SelectedIndex = .TXSTATI(0) And myGlobal.StatiDelta.mkStatoOn
-                        Me.cbStOn2.SelectedIndex = .TXSTATI(1) And myGlobal.StatiDelta.mkStatoOn
-                        Me.cbStOn3.SelectedIndex = .TXSTATI(2) And myGlobal.StatiDelta.mkStatoOn
-                        Me.cbStOn4.SelectedIndex = .TXSTATI(3) And myGlobal.StatiDelta.mkStatoOn
-                        Me.cbStOn5.SelectedIndex = .TXSTATI(4) And myGlobal.StatiDelta.mkStatoOn
-                        Me.cbStOn6.SelectedIndex = .TXSTATI(5) And myGlobal.StatiDelta.mkStatoOn
-                        Me.cbStOn7.SelectedIndex = .TXSTATI(6) And myGlobal.StatiDelta.mkStatoOn
-                        Me.cbStOn8.SelectedIndex = .TXSTATI(7) And myGlobal.StatiDelta.mkStatoOn
-                        Me.cbStOn9.SelectedIndex = .TXSTATI(8) And myGlobal.StatiDelta.mkStatoOn
+                        Me.cbStOn1.SelectedIndex = (.TXSTATI(0) And myGlobal.StatiDelta.mkStatoOn) >> 8
+                        Me.cbStOn2.SelectedIndex = (.TXSTATI(1) And myGlobal.StatiDelta.mkStatoOn) >> 8
+                        Me.cbStOn3.SelectedIndex = (.TXSTATI(2) And myGlobal.StatiDelta.mkStatoOn) >> 8
+                        Me.cbStOn4.SelectedIndex = (.TXSTATI(3) And myGlobal.StatiDelta.mkStatoOn) >> 8
+                        Me.cbStOn5.SelectedIndex = (.TXSTATI(4) And myGlobal.StatiDelta.mkStatoOn) >> 8
+                        Me.cbStOn6.SelectedIndex = (.TXSTATI(5) And myGlobal.StatiDelta.mkStatoOn) >> 8
+                        Me.cbStOn7.SelectedIndex = (.TXSTATI(6) And myGlobal.StatiDelta.mkStatoOn) >> 8
+                        Me.cbStOn8.SelectedIndex = (.TXSTATI(7) And myGlobal.StatiDelta.mkStatoOn) >> 8
+                        Me.cbStOn9.SelectedIndex = (.TXSTATI(8) And myGlobal.StatiDelta.mkStatoOn) >> 8
                     End If
                     ' Filter times for inputs 1 to 4 are scaled by 20, so 5 is shown as 100.
                     ' Inputs 5 to 9 are shown as stored.

@@ -3,7 +3,10 @@
 # locale the program was made for (Windows-1252 text, "," as decimal separator).
 set -u
 cd "$(dirname "$0")/.."
-dotnet build tests/GalreTor.Tests.vbproj -nologo -v q || exit 1
+dotnet build tests/GalreTor.Tests.vbproj -nologo -v q -clp:ErrorsOnly || exit 1
+dotnet build stubs/pocket/Pocket.vbproj -nologo -v q -clp:ErrorsOnly || exit 1
+gcc -shared -fPIC -O2 -o stubs/modemlines/libmodemlines.so stubs/modemlines/modemlines.c -ldl || exit 1
+export LD_PRELOAD="$(pwd)/stubs/modemlines/libmodemlines.so"
 export LANG=it_IT.ISO-8859-1 LC_ALL=it_IT.ISO-8859-1 MONO_IOMAP=all
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 xvfb-run -a -s "-screen 0 1600x1000x24" mono "$runner" tests/bin/Debug/net48/GalreTor.Tests.dll | tee /tmp/galretor-tests.log
