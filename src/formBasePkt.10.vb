@@ -733,7 +733,11 @@ Partial Public Class formBasePkt
         nDataTx = 0
         rwd.WriteParameters(downloadedPar, TxBuf, nDataTx)
         changedPar = New Parametri
-        CopyInMyClass(TxBuf, changedPar, 18)
+        If Not CopyInMyClass(TxBuf, changedPar, 18) Then
+            ' An erased pocket has nothing worth keeping: the defaults fill what is not shown.
+            rwd.WriteParameters(defaultPar, TxBuf, nDataTx)
+            CopyInMyClass(TxBuf, changedPar, 18)
+        End If
         Try
             With changedPar
                 .MODEL = [Enum].Parse(GetType(myGlobal.Model), cbModel.Text.Substring(0, 10).Replace("-", ""))
@@ -851,10 +855,10 @@ Partial Public Class formBasePkt
                 .TEMPOENABLEMANGROUND = CUShort(txtInManGround.Text) \ .TICK
 
                 ' The 869 boxes hold the raw value as read, or "MMM,ffffff" once a channel is picked.
-                If CreateInteger(txt869_1.Text, v) Or UInteger.TryParse(txt869_1.Text, v) Then .FTXRX_1 = v
-                If CreateInteger(txt869_2.Text, v) Or UInteger.TryParse(txt869_2.Text, v) Then .FTXRX_2 = v
-                If CreateInteger(txt869_3.Text, v) Or UInteger.TryParse(txt869_3.Text, v) Then .FTXRX_3 = v
-                If CreateInteger(txt869_4.Text, v) Or UInteger.TryParse(txt869_4.Text, v) Then .FTXRX_4 = v
+                If UInteger.TryParse(txt869_1.Text, v) OrElse CreateInteger(txt869_1.Text, v) Then .FTXRX_1 = v
+                If UInteger.TryParse(txt869_2.Text, v) OrElse CreateInteger(txt869_2.Text, v) Then .FTXRX_2 = v
+                If UInteger.TryParse(txt869_3.Text, v) OrElse CreateInteger(txt869_3.Text, v) Then .FTXRX_3 = v
+                If UInteger.TryParse(txt869_4.Text, v) OrElse CreateInteger(txt869_4.Text, v) Then .FTXRX_4 = v
                 .INTERVALLOFLICK = CUShort(CInt(txtIntervallo.Text) * 1000 \ .TICK100)
             End With
         Catch ex As Exception

@@ -15,6 +15,8 @@ Friend Class Line
     Public ReadOnly Output As New Text.StringBuilder
 
     Public Sub New(Optional ByVal withPocket As Boolean = True)
+        IO.File.Delete(PortName)
+        IO.File.Delete("/tmp/galretor-test-line")
         socat = Process.Start("socat", "pty,link=" & PortName & ",raw,echo=0 pty,link=/tmp/galretor-test-line,raw,echo=0")
         Threading.Thread.Sleep(500)
         If withPocket Then
@@ -52,6 +54,10 @@ Friend Class Line
         Dim info As FieldInfo = If(target.GetType().GetField(name, flags), target.GetType().GetField("_" & name, flags))
         Return info.GetValue(target)
     End Function
+
+    Shared Sub SetField(ByVal target As Object, ByVal name As String, ByVal value As Object)
+        target.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(target, value)
+    End Sub
 
     ''' <summary>A private handler of a form, called as its event calls it.</summary>
     Shared Sub Handler(ByVal target As Object, ByVal name As String, ByVal ParamArray args() As Object)

@@ -42,6 +42,7 @@ Public Class PortTests
     Public Sub OneReplyIsHandedOnWhole()
         RunUi(Sub()
                   Using line As New Line(False)
+                      Dim f As formBasePkt = MainForm()
                       Dim port As New clsComPort
                       Dim replies As New List(Of Byte())
                       AddHandler port.DataForMonitor, Sub(a, buf, fc, at, rcv)
@@ -50,17 +51,19 @@ Public Class PortTests
                                                       End Sub
                       port.SelectedPort.PortName = Line.PortName
                       port.OpenComPort()
+                      Pump(300)
                       Using far As New IO.FileStream("/tmp/galretor-test-line", IO.FileMode.Open)
                           Dim part(599) As Byte
                           far.Write(part, 0, 600) : far.Flush()
                           Pump(20)
                           far.Write(part, 0, 500) : far.Flush()
-                          Assert.True(WaitFor(Function() replies.Count > 0))
+                          Assert.True(WaitFor(Function() replies.Count > 0), "no reply")
                       End Using
                       Pump(200)
                       Assert.Equal(1, replies.Count)
                       Assert.Equal(1100, replies(0).Length)
                       port.CloseComPort(port.SelectedPort)
+                      f.Close()
                   End Using
               End Sub)
     End Sub

@@ -49,3 +49,33 @@ Friend Module Ui
     End Function
 
 End Module
+
+''' <summary>
+''' Answers the program's message boxes while a test runs, as a user would.
+''' </summary>
+Friend Class Answer
+    Implements IDisposable
+
+    Private WithEvents tick As New System.Windows.Forms.Timer With {.Interval = 100}
+    Public Reply As DialogResult
+    Public Count As Integer
+
+    Public Sub New(ByVal reply As DialogResult)
+        Me.Reply = reply
+        tick.Start()
+    End Sub
+
+    Private Sub tick_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tick.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name.Contains("MessageBox") Then
+                Count += 1
+                f.DialogResult = Reply
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        tick.Dispose()
+    End Sub
+
+End Class

@@ -9,8 +9,14 @@ gcc -shared -fPIC -O2 -o stubs/modemlines/libmodemlines.so stubs/modemlines/mode
 export LD_PRELOAD="$(pwd)/stubs/modemlines/libmodemlines.so"
 export LANG=it_IT.ISO-8859-1 LC_ALL=it_IT.ISO-8859-1 MONO_IOMAP=all
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
-xvfb-run -a -s "-screen 0 1600x1000x24" mono "$runner" tests/bin/Debug/net48/GalreTor.Tests.dll | tee /tmp/galretor-tests.log
+n=90; while [ -e /tmp/.X$n-lock ]; do n=$((n + 1)); done
+Xvfb :$n -screen 0 1600x1000x24 -nolisten tcp >/dev/null 2>&1 &
+xvfb=$!
+export DISPLAY=:$n
+sleep 2
+mono "$runner" tests/bin/Debug/net48/GalreTor.Tests.dll | tee /tmp/galretor-tests.log
 rc=${PIPESTATUS[0]}
+kill $xvfb
 total=$(grep -o 'Total: [0-9]*' /tmp/galretor-tests.log | grep -o '[0-9]*' | head -1)
 failed=$(grep -o 'Failed: [0-9]*' /tmp/galretor-tests.log | grep -o '[0-9]*' | head -1)
 errors=$(grep -o 'Errors: [0-9]*' /tmp/galretor-tests.log | grep -o '[0-9]*' | head -1)

@@ -1,0 +1,97 @@
+Public Class ParameterTests
+
+    Private Shared Function Connected(ByVal line As Line) As formBasePkt
+        Dim f As formBasePkt = MainForm()
+        Line.OpenFromDialog(f, Line.PortName)
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub AWrittenValueIsReadBack()
+        RunUi(Sub()
+                  Using line As New Line(), answer As New Answer(DialogResult.No)
+                      Dim f As formBasePkt = Connected(line)
+                      Line.Handler(f, "btnSync_Click", f.btnRead, EventArgs.Empty)
+                      Assert.Contains("I PARAMETRI SONO TUTTI DA INIZIALIZZARE", f.lbl_Warning.Text)
+                      Assert.True(f.btnWrite.Enabled, "write enabled")
+
+                      f.txtCode.Text = "77"
+                      f.txtPreTime1.Text = "600"
+                      Line.Handler(f, "btnWrite_Click", f.btnWrite, EventArgs.Empty)
+                      Assert.True(WaitFor(Function() f.lbl_Warning.Text.Contains("SCRITTURA PARAMETRI TERMINATA")), f.lbl_Warning.Text)
+                      Assert.True(line.Said("W PARA"), line.Output.ToString())
+
+                      f.txtCode.Text = "1"
+                      Line.Handler(f, "btnSync_Click", f.btnRead, EventArgs.Empty)
+                      Assert.Contains("Lettura completata correttamente", f.lbl_Warning.Text)
+                      Assert.Equal("77", f.txtCode.Text)
+                      Assert.Equal("600", f.txtPreTime1.Text)
+                      Assert.Equal("02", f.txtFwVersion.Text)
+                      f.Close()
+                  End Using
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ASilentPocketEndsTheReadWithAWarning()
+        RunUi(Sub()
+                  Using line As New Line(False)
+                      Dim f As formBasePkt = Connected(line)
+                      Line.Handler(f, "btnSync_Click", f.btnRead, EventArgs.Empty)
+                      Assert.Contains("NESSUNA RISPOSTA", f.lbl_Warning.Text)
+                      f.Close()
+                  End Using
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WithNoPortOpenNothingIsSent()
+        RunUi(Sub()
+                  Dim f As formBasePkt = MainForm()
+                  Line.Handler(f, "btnSync_Click", f.btnRead, EventArgs.Empty)
+                  Assert.Contains("PORTA SERIALE NON APERTA", f.lbl_Warning.Text)
+                  Assert.False(f.btnWrite.Enabled)
+                  f.Close()
+              End Sub)
+    End Sub
+
+    Private Shared Function Screen(ByVal parent As Control) As String
+        Dim text As New Text.StringBuilder
+        For Each c As Control In parent.Controls
+            If TypeOf c Is TextBox Or TypeOf c Is ComboBox Then text.AppendLine(c.Name & "=" & c.Text)
+            If TypeOf c Is CheckBox Then text.AppendLine(c.Name & "=" & DirectCast(c, CheckBox).Checked)
+            If TypeOf c Is RadioButton Then text.AppendLine(c.Name & "=" & DirectCast(c, RadioButton).Checked)
+            text.Append(Screen(c))
+        Next
+        Return text.ToString()
+    End Function
+
+    <Fact>
+    Public Sub WhatIsWrittenIsWhatTheScreenShowed()
+        RunUi(Sub()
+                  Using line As New Line(), answer As New Answer(DialogResult.No)
+                      Dim f As formBasePkt = Connected(line)
+                      Dim p As New Parametri
+                      With p
+                          .CODICE = 321 : .FREQUENZATX_CH1 = 160525000 : .TEMPOALZO_1 = 30 : .NUMERORETRY = 5
+                          .TEMPOPREALLARME = 90 : .ANGOLO = 60 : .TXSTATI(2) = 2 + 256 : .INDICEMAPPA(1) = 3
+                          .CODECONTACTID(3) = 150 : .BITMAPFLAG = .BITMAPFLAG Or myGlobal.mkBitMapFlag1.mkVibraCall
+                          .PULSANDMODE = 512 + 1 : .PKTARIPOSO = 2 : .TONO_CANALE1 = 5 : .IDENT = &H1234
+                          .NUMSERIE = 4321 : .TEMPOFILTRAON(0) = 10 : .FTXRX_2 = 869550000 : .TEMPORIPRISTINO = 300
+                      End With
+                      Line.SetField(f, "downloadedPar", p)
+                      Line.Handler(f, "InitTabPage", p)
+                      Dim shown As String = Screen(f)
+                      Assert.Contains("txtCode=321", shown)
+
+                      Line.Handler(f, "btnWrite_Click", f.btnWrite, EventArgs.Empty)
+                      Dim taken As Parametri = Line.Field(f, "changedPar")
+                      Line.SetField(f, "downloadedPar", taken)
+                      Line.Handler(f, "InitTabPage", taken)
+                      Assert.Equal(shown, Screen(f))
+                      f.Close()
+                  End Using
+              End Sub)
+    End Sub
+
+End Class
