@@ -639,6 +639,19 @@ Partial Public Class formBasePkt
         AboutBox3.ShowDialog()
     End Sub
 
+    ''' <summary>
+    ''' "Apri Monitor": shows the serial monitor, made again when it was closed.
+    ''' </summary>
+    Private Sub tsmnu_openMonitor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmnu_openMonitor.Click
+        If evMonitor.IsDisposed Then
+            evMonitor = New formSerialMonitor
+            AddHandler evMonitor.SendToBase, AddressOf DataFromMonitor
+        End If
+        evMonitor.Show()
+        evMonitor.WindowState = FormWindowState.Normal
+        evMonitor.BringToFront()
+    End Sub
+
     Private Sub btnCloseProgram_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCloseProgram.Click
         Me.Close()
     End Sub

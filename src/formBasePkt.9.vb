@@ -71,6 +71,29 @@ Partial Public Class formBasePkt
         e.Handled = Mix.chkHex(e.KeyChar)
     End Sub
 
+    Private Sub TxtNumber_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _
+    txtAllertaBatteria.KeyPress, txtAngle.KeyPress, txtCalibraFRC.KeyPress, txtCheckDuty869.KeyPress, txtDeadBatt.KeyPress, _
+    txtDevia.KeyPress, txtDoubleClickTime.KeyPress, txtFilterSmall.KeyPress, txtFliccker.KeyPress, txtGreenONservice.KeyPress, _
+    txtGreenOffToggleP2P3.KeyPress, txtGreenOffservice.KeyPress, txtGreenOnToggleP2P3.KeyPress, txtGreenToggleP1P4.KeyPress, _
+    txtGreenToggleP2P3.KeyPress, txtId1.KeyPress, txtId2.KeyPress, txtId3.KeyPress, txtId4.KeyPress, txtId5.KeyPress, _
+    txtId6.KeyPress, txtId7.KeyPress, txtId8.KeyPress, txtInManGround.KeyPress, txtInService.KeyPress, txtLowBatt.KeyPress, _
+    txtMaxBusy869.KeyPress, txtMaxColpi.KeyPress, txtNumberTapTap.KeyPress, txtPausaTap.KeyPress, txtPreAlarm.KeyPress, _
+    txtPreTime1.KeyPress, txtRedOffPreAll.KeyPress, txtRedOnPreAll.KeyPress, txtRetryMsg.KeyPress, txtRicarica.KeyPress, _
+    txtRipristino.KeyPress, txtSerialProduct.KeyPress, txtSurvival.KeyPress, txtTimeInclination.KeyPress, txtTimeLock.KeyPress, _
+    txtTimeReboot.KeyPress, txtTimeVibra.KeyPress, txtToff1.KeyPress, txtToff2.KeyPress, txtToff3.KeyPress, txtToff4.KeyPress, _
+    txtToff5.KeyPress, txtToff6.KeyPress, txtToff7.KeyPress, txtToff8.KeyPress, txtToggleP2P3.KeyPress, txtTon1.KeyPress, _
+    txtTon2.KeyPress, txtTon3.KeyPress, txtTon4.KeyPress, txtTon5.KeyPress, txtTon6.KeyPress, txtTon7.KeyPress, _
+    txtTon8.KeyPress, txtWaitRepeate.KeyPress, txtWindowTapTap.KeyPress
+        e.Handled = Mix.chkNumber(e.KeyChar)
+    End Sub
+
+    ''' <summary>
+    ''' The frequency also takes the culture's decimal separator (set in formBasePkt_Load).
+    ''' </summary>
+    Private Sub txtFTX1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtFTX1.KeyPress
+        e.Handled = Mix.chkSingle(e.KeyChar, separator)
+    End Sub
+
     Private Sub txtFTX2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtFTX2.Validating
         Dim v As UInteger = 0
         Dim t As Boolean

@@ -255,6 +255,10 @@ Public Class formSerialMonitor
         AddHandler formBasePkt.WriteRequest, AddressOf DataFromFormBase
     End Sub
 
+    Private Sub formSerialMonitor_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        RemoveHandler formBasePkt.WriteRequest, AddressOf DataFromFormBase
+    End Sub
+
     Private Sub btnSetEncode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetEncode.Click
         Dim encoding As Integer
         If txtValEncoding.Text <> "" Then
