@@ -46,6 +46,8 @@ Friend Class Line
     Public Sub Dispose() Implements IDisposable.Dispose
         StopPocket()
         If Not socat.HasExited Then socat.Kill() : socat.WaitForExit()
+        IO.File.Delete(PortName)
+        IO.File.Delete("/tmp/galretor-test-line")
     End Sub
 
     ''' <summary>A private member of a form (a WithEvents one is kept as _name).</summary>
