@@ -31,11 +31,7 @@ Friend Module Ui
     End Function
 
     Sub Pump(ByVal ms As Integer)
-        Dim until As Date = Date.Now.AddMilliseconds(ms)
-        Do
-            Application.DoEvents()
-            Thread.Sleep(5)
-        Loop While Date.Now < until
+        WaitFor(Function() False, ms)
     End Sub
 
     Function WaitFor(ByVal cond As Func(Of Boolean), Optional ByVal ms As Integer = 5000) As Boolean
