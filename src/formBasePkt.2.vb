@@ -91,6 +91,8 @@ Partial Public Class formBasePkt
     Private defaultPar As New Parametri
     Private downloadedPar As New Parametri
     Private changedPar As New Parametri
+    ''' <summary>The parameters InitTabPage last showed; InitcbSwitch maps the inputs from them.</summary>
+    Private shownPar As Parametri = downloadedPar
 
     Private downloadedEEPROM As New clsEEPROM
     Private defaultEEPROM As New clsEEPROM

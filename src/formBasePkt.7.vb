@@ -500,7 +500,7 @@ Partial Public Class formBasePkt
 
 
             'Indico gli input da mappare
-            With downloadedPar
+            With shownPar
                 ' Each INDICEMAPPA value must be a valid index in the list just filled: 0..8 for
                 ' inputs, 0..4 for outputs. Otherwise setting it throws and the function returns
                 ' False.
@@ -595,7 +595,7 @@ Partial Public Class formBasePkt
                 cbInputTest.Items.Clear()
             Next
 
-            ' The lists are refilled from downloadedPar after clearing. Protocol 6 keeps the
+            ' The lists are refilled from the parameters on screen after clearing. Protocol 6 keeps the
             ' previous gbAssignInput caption.
             Select Case cbProtocol.SelectedIndex
                 Case 0, 3, 4 ' tutti bidirezionali

@@ -34,6 +34,7 @@ Partial Public Class formBasePkt
                 TbPg = New TbPg(AddressOf InitTabPage)
                 Me.TabControl1.Invoke(TbPg, New Object() {myObj})
             Else
+                shownPar = myObj
 
                 ' When Product is 0, TabPage10 is taken off the tab control.
                 If Product = 0 Then

@@ -981,7 +981,7 @@ Partial Public Class formBasePkt
         FormDBActivate("TabRadio")
     End Sub
     Private Sub tstmcPar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tstmcPar.Click
-        FormDBActivate("TabPar")
+        FormDBActivate(NTABPAR)
     End Sub
     Private Sub tstmcAree_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tstmcAree.Click
         FormDBActivate("TabArea")
