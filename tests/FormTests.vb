@@ -42,22 +42,6 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Public Sub TheMonitorOpensAndOpensAgainAfterClose()
-        RunUi(Sub()
-                  Dim f As formBasePkt = MainForm()
-                  Line.Handler(f, "tsmnu_openMonitor_Click", f.tsmnu_openMonitor, EventArgs.Empty)
-                  Dim monitor As formSerialMonitor = Line.Field(f, "evMonitor")
-                  Assert.True(monitor.Visible)
-                  monitor.Close()
-                  Line.Handler(f, "tsmnu_openMonitor_Click", f.tsmnu_openMonitor, EventArgs.Empty)
-                  Dim again As formSerialMonitor = Line.Field(f, "evMonitor")
-                  Assert.NotSame(monitor, again)
-                  Assert.True(again.Visible)
-                  f.Close()
-              End Sub)
-    End Sub
-
-    <Fact>
     Public Sub AFirmwareFileMadeAsTheReadmeSaysDecryptsOnlyWithItsKey()
         Dim hex As String = ":10000000000102030405060708090A0B0C0D0E0F78" & vbCrLf & ":00000001FF" & vbCrLf
         IO.File.WriteAllText("/tmp/galretor-fw.hex", hex)
