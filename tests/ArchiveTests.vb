@@ -48,8 +48,7 @@ Public Class ArchiveTests
     Public Sub AWrittenPocketIsSavedOnceAndImportedAsItWas()
         RunUi(Sub()
                   Using archive As New Archive(), line As New Line(), answer As New Answer(DialogResult.Yes)
-                      Dim f As formBasePkt = MainForm()
-                      Line.OpenFromDialog(f, Line.PortName)
+                      Dim f As formBasePkt = Line.Connected()
                       Line.Handler(f, "btnSync_Click", f.btnRead, EventArgs.Empty)
                       f.txtIdent.Text = "4660"
                       f.txtCode.Text = "77"

@@ -66,6 +66,13 @@ Friend Class Line
         target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, args)
     End Sub
 
+    ''' <summary>The main form with its port opened on the line to the stand-in.</summary>
+    Shared Function Connected() As formBasePkt
+        Dim f As formBasePkt = MainForm()
+        OpenFromDialog(f, PortName)
+        Return f
+    End Function
+
     ''' <summary>"Scelta COM" as the user uses it: the port chosen in the list, then Apri.</summary>
     Shared Sub OpenFromDialog(ByVal f As formBasePkt, ByVal port As String)
         Dim dialog As formPortSetting = Field(f, "evMyComSetting")

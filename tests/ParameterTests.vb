@@ -1,16 +1,10 @@
 Public Class ParameterTests
 
-    Private Shared Function Connected(ByVal line As Line) As formBasePkt
-        Dim f As formBasePkt = MainForm()
-        Line.OpenFromDialog(f, Line.PortName)
-        Return f
-    End Function
-
     <Fact>
     Public Sub AWrittenValueIsReadBack()
         RunUi(Sub()
                   Using line As New Line(), answer As New Answer(DialogResult.No)
-                      Dim f As formBasePkt = Connected(line)
+                      Dim f As formBasePkt = Line.Connected()
                       Line.Handler(f, "btnSync_Click", f.btnRead, EventArgs.Empty)
                       Assert.Contains("I PARAMETRI SONO TUTTI DA INIZIALIZZARE", f.lbl_Warning.Text)
                       Assert.True(f.btnWrite.Enabled, "write enabled")
@@ -36,7 +30,7 @@ Public Class ParameterTests
     Public Sub ASilentPocketEndsTheReadWithAWarning()
         RunUi(Sub()
                   Using line As New Line(False)
-                      Dim f As formBasePkt = Connected(line)
+                      Dim f As formBasePkt = Line.Connected()
                       Line.Handler(f, "btnSync_Click", f.btnRead, EventArgs.Empty)
                       Assert.Contains("NESSUNA RISPOSTA", f.lbl_Warning.Text)
                       f.Close()
@@ -70,7 +64,7 @@ Public Class ParameterTests
     Public Sub WhatIsWrittenIsWhatTheScreenShowed()
         RunUi(Sub()
                   Using line As New Line(), answer As New Answer(DialogResult.No)
-                      Dim f As formBasePkt = Connected(line)
+                      Dim f As formBasePkt = Line.Connected()
                       Dim p As New Parametri
                       With p
                           .CODICE = 321 : .FREQUENZATX_CH1 = 160525000 : .TEMPOALZO_1 = 30 : .NUMERORETRY = 5

@@ -13,8 +13,7 @@ Public Class ProductionTests
     Public Sub TestValuesAreReadWrittenCheckedAndPutBack()
         RunUi(Sub()
                   Using line As New Line(), answer As New Answer(DialogResult.Yes)
-                      Dim f As formBasePkt = MainForm()
-                      Line.OpenFromDialog(f, Line.PortName)
+                      Dim f As formBasePkt = Line.Connected()
                       Assert.True(Eeprom(f, "btnReadEeprom_Click", f.btnReadEeprom, "Lettura eeprom completata"), f.lbl_Warning.Text)
                       f.txtp2.Text = "123"
                       f.txtP11.Text = "7"
@@ -40,8 +39,7 @@ Public Class ProductionTests
     Public Sub EachTestButtonSendsItsCommandAndTheTimerGivesThePanelBack()
         RunUi(Sub()
                   Using line As New Line(), answer As New Answer(DialogResult.Yes)
-                      Dim f As formBasePkt = MainForm()
-                      Line.OpenFromDialog(f, Line.PortName)
+                      Dim f As formBasePkt = Line.Connected()
                       Line.Handler(f, "btnSync_Click", f.btnRead, EventArgs.Empty)
                       f.txtVolume.Text = "3"
                       f.txtPreTimeTest.Text = "2"
@@ -63,8 +61,7 @@ Public Class ProductionTests
     Public Sub TheMonitorShowsTheLineAndSendsWhatIsTyped()
         RunUi(Sub()
                   Using line As New Line(), answer As New Answer(DialogResult.Yes)
-                      Dim f As formBasePkt = MainForm()
-                      Line.OpenFromDialog(f, Line.PortName)
+                      Dim f As formBasePkt = Line.Connected()
                       Line.Handler(f, "tsmnu_openMonitor_Click", f.tsmnu_openMonitor, EventArgs.Empty)
                       Dim monitor As formSerialMonitor = Line.Field(f, "evMonitor")
                       monitor.Close()
