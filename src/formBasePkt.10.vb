@@ -33,6 +33,7 @@ Partial Public Class formBasePkt
             MsgBox("La banda radio del pocket è diversa dalla banda" & vbCrLf & _
                   "memorizzata negli attributi dell'area appena selezionata." & vbCrLf & _
                   "Per proseguire occorre cambiare le impostazioni!", MsgBoxStyle.OkOnly, "Attenzione")
+            StopRecursive = False
             Exit Sub
         End If
 
@@ -833,8 +834,8 @@ Partial Public Class formBasePkt
 
                 .BATTERIASCARICA = CUShort(txtLowBatt.Text)
                 .BATTERIAMORTA = CUShort(txtDeadBatt.Text)
-                .BATTERIAALLERTA = CUShort(txtRicarica.Text)
-                .BATTERIARICARICA = CUShort(txtAllertaBatteria.Text)
+                .BATTERIAALLERTA = CUShort(txtAllertaBatteria.Text)
+                .BATTERIARICARICA = CUShort(txtRicarica.Text)
                 .REDPULSEONPREALARM = CUShort(txtRedOnPreAll.Text) \ .TICK100
                 .REDPULSEOFFPREALARM = CUShort(txtRedOffPreAll.Text) \ .TICK100
                 .GREENONSERVICE = CUShort(txtGreenToggleP1P4.Text) \ .TICK100
@@ -883,7 +884,7 @@ Partial Public Class formBasePkt
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
         If MsgBox("Tutte le nuove impostazioni saranno annullate" & vbCrLf & vbCrLf & _
                   "Confermi?", MsgBoxStyle.YesNo, "Attenzione") = MsgBoxResult.No Then Exit Sub
-        If ReadOK Then InitTabPage(downloadedPar) Else InitTabPage(defaultPar)
+        InitTabPage(shownPar)
     End Sub
 
     Private Sub btnOriginal_Click(sender As Object, e As EventArgs) Handles btnOriginal.Click

@@ -426,8 +426,8 @@ Partial Public Class formBasePkt
 
                     Me.txtLowBatt.Text = .BATTERIASCARICA.ToString
                     Me.txtDeadBatt.Text = .BATTERIAMORTA.ToString
-                    Me.txtRicarica.Text = .BATTERIAALLERTA.ToString
-                    Me.txtAllertaBatteria.Text = .BATTERIARICARICA.ToString
+                    Me.txtRicarica.Text = .BATTERIARICARICA.ToString
+                    Me.txtAllertaBatteria.Text = .BATTERIAALLERTA.ToString
 
                     Me.txtRedOnPreAll.Text = (.REDPULSEONPREALARM * .TICK100).ToString
                     Me.txtRedOffPreAll.Text = (.REDPULSEOFFPREALARM * .TICK100).ToString

@@ -121,6 +121,15 @@ Public Class ArchiveTests
                       Assert.True(f.rb25.Checked, "spacing")
                       Assert.True(f.chkForSos.Checked, "sos")
                       Assert.False(f.chkForGeneric.Checked)
+
+                      ' An area of another band is refused, and the band choice still answers.
+                      Call New clsOleDB().UpdateOrCreateRecordArea(archive.Conn, 0, NTABAREA, "Sud", 9, "pw", "", 5, "", "", 0, False, False, False, "")
+                      db = ArchiveWindow(f, "btnAree_Click", f.btnAreeDB)
+                      SelectRow(db, 1)
+                      Line.Handler(db, "btnRdRecord_Click", db.btnRdRecord, EventArgs.Empty)
+                      Assert.Equal("42", f.txtAreaCode.Text)
+                      f.cbBanda.SelectedIndex = 0
+                      Assert.Equal("160,500000", f.txtFTX1.Text)
                       f.Close()
                   End Using
               End Sub)

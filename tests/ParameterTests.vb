@@ -8,6 +8,7 @@ Public Class ParameterTests
                       Line.Handler(f, "btnSync_Click", f.btnRead, EventArgs.Empty)
                       Assert.Contains("I PARAMETRI SONO TUTTI DA INIZIALIZZARE", f.lbl_Warning.Text)
                       Assert.True(f.btnWrite.Enabled, "write enabled")
+                      Assert.Equal("1", Cancelled(f, answer))
 
                       f.txtCode.Text = "77"
                       f.txtPreTime1.Text = "600"
@@ -21,10 +22,20 @@ Public Class ParameterTests
                       Assert.Equal("77", f.txtCode.Text)
                       Assert.Equal("600", f.txtPreTime1.Text)
                       Assert.Equal("02", f.txtFwVersion.Text)
+                      Assert.Equal("77", Cancelled(f, answer))
                       f.Close()
                   End Using
               End Sub)
     End Sub
+
+    ''' <summary>Codice after it is changed and "Annulla" is confirmed.</summary>
+    Private Shared Function Cancelled(ByVal f As formBasePkt, ByVal answer As Answer) As String
+        f.txtCode.Text = "9"
+        answer.Reply = DialogResult.Yes
+        Line.Handler(f, "btnCancel_Click", f.btnCancel, EventArgs.Empty)
+        answer.Reply = DialogResult.No
+        Return f.txtCode.Text
+    End Function
 
     <Fact>
     Public Sub ASilentPocketEndsTheReadWithAWarning()
@@ -72,14 +83,18 @@ Public Class ParameterTests
                           .CODECONTACTID(3) = 150 : .BITMAPFLAG = .BITMAPFLAG Or myGlobal.mkBitMapFlag1.mkVibraCall
                           .PULSANDMODE = 512 + 1 : .PKTARIPOSO = 2 : .TONO_CANALE1 = 5 : .IDENT = &H1234
                           .NUMSERIE = 4321 : .TEMPOFILTRAON(0) = 10 : .FTXRX_2 = 869550000 : .TEMPORIPRISTINO = 300
+                          .BATTERIARICARICA = 4100
                       End With
                       Line.SetField(f, "downloadedPar", p)
                       Line.Handler(f, "InitTabPage", p)
                       Dim shown As String = Screen(f)
                       Assert.Contains("txtCode=321", shown)
+                      Assert.Equal("4100", f.txtRicarica.Text)
+                      Assert.Equal("3700", f.txtAllertaBatteria.Text)
 
                       Line.Handler(f, "btnWrite_Click", f.btnWrite, EventArgs.Empty)
                       Dim taken As Parametri = Line.Field(f, "changedPar")
+                      Assert.Equal(4100US, taken.BATTERIARICARICA)
                       Line.SetField(f, "downloadedPar", taken)
                       Line.Handler(f, "InitTabPage", taken)
                       Assert.Equal(shown, Screen(f))

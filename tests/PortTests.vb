@@ -6,6 +6,8 @@ Public Class PortTests
     Public Sub TheChosenPortOpensAndCloses()
         RunUi(Sub()
                   Using line As New Line(False)
+                      ' As on a new install: no saved settings.
+                      GalreTor.My.MySettings.Default.Reset()
                       Dim f As formBasePkt = MainForm()
                       Line.OpenFromDialog(f, Line.PortName)
                       Dim port As clsComPort = Line.Field(f, "SerialPortLocal")
@@ -15,6 +17,8 @@ Public Class PortTests
                       dialog.DisplayComPorts(port, False, formBasePkt.typeSerial.locale)
                       Line.Handler(dialog, "btnClose_Click", dialog.btnClose, EventArgs.Empty)
                       Assert.False(port.SelectedPort.IsOpen)
+                      dialog.DisplayComPorts(port, False, formBasePkt.typeSerial.locale)
+                      Assert.Equal(115200, dialog.cmbBitRate.SelectedItem)
                       f.Close()
                   End Using
               End Sub)

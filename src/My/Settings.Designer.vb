@@ -78,7 +78,8 @@ Namespace My
         End Property
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
-         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("115200")>  _
         Public Property LocalBitRate() As Integer
             Get
                 Return CType(Me("LocalBitRate"),Integer)
