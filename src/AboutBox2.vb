@@ -159,7 +159,7 @@ Public NotInheritable Class AboutBox2
             End If
             If sender Is rb7 Then
                 Color1 = 4
-                Color2 = 4
+                Color2 = 1
                 timeon = 400
                 timeoff = 500
             End If

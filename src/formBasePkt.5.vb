@@ -115,6 +115,7 @@ Partial Public Class formBasePkt
                                 Me.WriteOK = True
                                 WrWarn("Scrittura eeprom completata")
                                 downloadedEEPROM = changedEEPROM
+                                changedEEPROM = New clsEEPROM
                             End If
                         End If
                         writeDone = True

@@ -103,8 +103,8 @@ Public Class formHandleDB
             DataGridView1.Columns(7).HeaderText = "Passo di Canale"
             DataGridView1.Columns(8).HeaderText = "Velocità di Tx"
             DataGridView1.Columns(9).HeaderText = "Impiego Generico"
-            DataGridView1.Columns(10).HeaderText = "Impiego per SOS"
-            DataGridView1.Columns(11).HeaderText = "Attivazioni Protette"
+            DataGridView1.Columns(10).HeaderText = "Attivazioni Protette"
+            DataGridView1.Columns(11).HeaderText = "Impiego per SOS"
             DataGridView1.Columns(12).HeaderText = "Note di Installazione"
 
         End If

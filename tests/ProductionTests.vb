@@ -19,17 +19,21 @@ Public Class ProductionTests
                       f.txtP11.Text = "7"
                       Assert.True(Eeprom(f, "btnWriteEeprom_Click", f.btnWriteEeprom, "Scrittura eeprom completata"), f.lbl_Warning.Text)
                       Assert.True(line.Said("W EEPR"), line.Output.ToString())
-                      f.txtp2.Text = "5"
-                      Assert.True(Eeprom(f, "btnReadEeprom_Click", f.btnReadEeprom, "Lettura eeprom completata"), f.lbl_Warning.Text)
-                      Assert.Equal("123", f.txtp2.Text)
-                      Assert.Equal("7", f.txtP11.Text)
 
+                      ' After a refused write "Annulla Modifiche" shows the values last written.
+                      Dim frc As String = f.txtp1.Text
+                      f.txtp1.Text = "999"
                       f.txtp3.Text = "abc"
                       Line.Handler(f, "btnWriteEeprom_Click", f.btnWriteEeprom, EventArgs.Empty)
                       Assert.Contains("Scrittura EEPROM non consentita", f.lbl_Warning.Text)
                       Line.Handler(f, "btnOriginal_Click", f.btnOriginal, EventArgs.Empty)
+                      Assert.Equal(frc, f.txtp1.Text)
                       Assert.Equal("65535", f.txtp3.Text)
+
+                      f.txtp2.Text = "5"
+                      Assert.True(Eeprom(f, "btnReadEeprom_Click", f.btnReadEeprom, "Lettura eeprom completata"), f.lbl_Warning.Text)
                       Assert.Equal("123", f.txtp2.Text)
+                      Assert.Equal("7", f.txtP11.Text)
                       f.Close()
                   End Using
               End Sub)
