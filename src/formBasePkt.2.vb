@@ -91,7 +91,7 @@ Partial Public Class formBasePkt
     Private defaultPar As New Parametri
     Private downloadedPar As New Parametri
     Private changedPar As New Parametri
-    ''' <summary>The parameters InitTabPage last showed; InitcbSwitch maps the inputs from them.</summary>
+    ''' <summary>The parameters InitTabPage last showed; InitcbSwitch maps the inputs from them and Annulla shows them again.</summary>
     Private shownPar As Parametri = downloadedPar
 
     Private downloadedEEPROM As New clsEEPROM
