@@ -29,6 +29,7 @@ Public Class ProductionTests
                       Line.Handler(f, "btnOriginal_Click", f.btnOriginal, EventArgs.Empty)
                       Assert.Equal(frc, f.txtp1.Text)
                       Assert.Equal("65535", f.txtp3.Text)
+                      Assert.Equal("123", f.txtp2.Text)
 
                       f.txtp2.Text = "5"
                       Assert.True(Eeprom(f, "btnReadEeprom_Click", f.btnReadEeprom, "Lettura eeprom completata"), f.lbl_Warning.Text)
