@@ -222,8 +222,7 @@ Partial Public Class formBasePkt
         Dim myEnd As Boolean
         Try
 
-            ' Text of 4096 characters or fewer skips parsing. The block count below then comes
-            ' from padding alone.
+            ' Text of 4096 characters or fewer is no firmware image and is refused.
             If myStrFw.Length > 4096 Then
                 ' InStr returns 1-based positions and 0 when the text is not found. Each marker is
                 ' searched from the previous one, so the markers must appear in this order. Below,
@@ -334,6 +333,12 @@ Partial Public Class formBasePkt
                     End If
                 Loop Until myEnd = True
 
+            Else
+                lbl_Warning.Text = "FORMATO FILE NON VALIDO. OPERAZIONE ANNULLATA"
+                myStrFw = ""
+                MyBret = False
+                btnGetApp.Enabled = True
+                Exit Sub
             End If
             ReducLen = Offset
 
@@ -384,12 +389,12 @@ Partial Public Class formBasePkt
             RxNACKBoot = False
             If RqSendBlk Then
                 WrWarn("NACK!  .. retry ..")
-                ' A NACK resends by stepping the index back one. With BloccoFlash at 0 or 1 there
-                ' is neither a resend nor an abort, and the watchdog timer decides instead.
+                ' A NACK resends the block last sent. With BloccoFlash at 0 or 1 there is neither
+                ' a resend nor an abort, and the watchdog timer decides instead.
                 If BloccoFlash > 1 Then
                     If (retry > 0) Then
                         retry = retry - 1
-                        BloccoFlash = BloccoFlash - 1
+                        BloccoFlash = sentBlock
                         SendBlock()
                     Else
                         RqSendBlk = False
@@ -504,7 +509,17 @@ Partial Public Class formBasePkt
                     uploadFW(6 + myIndx) = Not uploadFW(6 + myIndx)                     'The complement is for error check on receiver side    
                     myIndx = myIndx + 1
                 Loop Until myIndx > 1535                    'Smaller data packets (1536) to let time to the MCU to write in FLAsh
-                If Myend = False Then BloccoFlash = BloccoFlash + 1
+                ' An empty block is stepped over in the same order as a sent one, so block 8 still
+                ' follows the last block.
+                If Myend = False Then
+                    If BloccoFlash = 8 Then
+                        BloccoFlash = lastBlock
+                    Else
+                        BloccoFlash = BloccoFlash + 1
+                        If BloccoFlash > 4 And BloccoFlash < 8 Then BloccoFlash = 9
+                        If BloccoFlash = lastBlock Then BloccoFlash = 8
+                    End If
+                End If
                 'Controllo per l'avanzamento della progressbar in fase di caricamento
                 If BloccoFlash = lastBlock - 1 Then
                     RefrProgBar(ProgressBar1, lastBlock)
@@ -560,6 +575,7 @@ Partial Public Class formBasePkt
             ' data block, 4 s before one.
             TimerWrFlash.Interval = 12000
             SerialPortLocal.WriteToComPort(uploadFW, 6 + 1536 + 4)      'Invio del singolo blocco dati a seriale.
+            sentBlock = BloccoFlash
             ' Blocks are not sent in index order. After 4 the index jumps to 9 and runs up to
             ' lastBlock - 1. On reaching lastBlock it goes back to 8, and after 8 it becomes
             ' lastBlock, which ends the upload on the next call. With lastBlock = 12 the order is
@@ -690,9 +706,8 @@ Partial Public Class formBasePkt
             txtRange.Text = "Range ammesso: 1 .. 1023"
             txtCodeRete.Enabled = False
 
-            ' Without encryption the code must be 1..1023, so a larger value falls back to 1. The
-            ' text must be numeric for CType.
-            If (CType(txtCode.Text, UInt32) > 1023) Then
+            ' Without encryption the code must be 1..1023, so a larger value falls back to 1.
+            If Val(txtCode.Text) > 1023 Then
                 txtCode.Text = "1"
             End If
         End If

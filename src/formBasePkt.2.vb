@@ -168,6 +168,8 @@ Partial Public Class formBasePkt
 #Region " 'Variable - Flash programmer' "
 
     Private BloccoFlash As Object = 0
+    ''' <summary>The block last sent, which a NACK sends again.</summary>
+    Private sentBlock As Object = 0
     ''' <summary>
     ''' The constant declared below is already resolved here, so this starts at 128.
     ''' </summary>

@@ -137,7 +137,7 @@ Partial Public Class formBasePkt
         ChkObjLimit(i).max = 999
         i += 1
 
-        txtId3.Tag = i
+        txtId2.Tag = i
         ChkObjLimit(i).min = 100
         ChkObjLimit(i).max = 999
         i += 1
@@ -551,14 +551,14 @@ Partial Public Class formBasePkt
 
         My.Settings.LocalComPort = saveLocalPortName
         My.Settings.LocalBitRate = saveLocalBitRate
-        My.Settings.LocalHandShake = Handshake.None
+        My.Settings.LocalHandShake = saveLocaldHandshake
 
         My.Settings.LocalOpenComOnStartUp = savedStartupLocal
 
 
         My.Settings.ModemComPort = saveModemPortName
         My.Settings.ModemBitRate = saveModemBitRate
-        My.Settings.ModemHandshake = Handshake.None
+        My.Settings.ModemHandshake = saveModemdHandshake
         My.Settings.ModemOpenComOnStartup = savedStartupGsm
 
 

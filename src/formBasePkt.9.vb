@@ -42,8 +42,8 @@ Partial Public Class formBasePkt
 
             vmin = CInt(ChkObjLimit(t).min)
             vmax = CInt(ChkObjLimit(t).max)
-            ' An empty box passes. Non-numeric text makes CInt throw, and the catch only shows a
-            ' message without setting e.Cancel.
+            ' An empty box passes. Non-numeric text makes CInt throw, and the catch shows a
+            ' message and keeps the focus in the box.
             If (txt.Text <> "") Then
                 If (CInt(txt.Text) < vmin) Or _
                    (CInt(txt.Text) > vmax) Then
@@ -61,6 +61,7 @@ Partial Public Class formBasePkt
             End If
         Catch ex As Exception
             MsgBox("Ci sono problemi nei valori impostati." + Chr(13) + Chr(10) + ex.Message, MsgBoxStyle.Critical, "Attenzione")
+            e.Cancel = True
         End Try
     End Sub
 
@@ -931,7 +932,7 @@ Partial Public Class formBasePkt
                 Me.txtRange.Text = "Range ammesso: 1 .. 9999"
             Else
                 Me.cbProtocol.SelectedIndex = 1
-                If CUInt(txtCode.Text) > 1023 Then txtCode.Text = "1"
+                If Val(txtCode.Text) > 1023 Then txtCode.Text = "1"
             End If
         End If
 
@@ -972,7 +973,7 @@ Partial Public Class formBasePkt
         End If
         Me.btnAREA.BackColor = Me.evidenceColor
         Me.btnSchema4.Visible = True
-        Me.StopRecursive = False
+        Me.StopRecursive = stopRec_Orig
     End Sub
 
 #End Region

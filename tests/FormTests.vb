@@ -23,6 +23,25 @@ Public Class FormTests
     End Sub
 
     <Fact>
+    Public Sub TheTransmissionModesTakeAnEmptyCodeAndKeepTheGuard()
+        RunUi(Sub()
+                  Dim f As formBasePkt = MainForm()
+                  f.txtCode.Text = ""
+                  f.chkCripto.Checked = True
+                  f.chkCripto.Checked = False
+                  Line.Handler(f, "btnMONO_Click", f.btnMONO, EventArgs.Empty)
+                  Assert.Equal(1, f.cbProtocol.SelectedIndex)
+                  Assert.False(Line.Field(f, "StopRecursive"))
+                  ' Called while another handler holds the guard, the area mode leaves it held.
+                  Line.SetField(f, "StopRecursive", True)
+                  Line.Handler(f, "btnAREA_Click", f.btnAREA, EventArgs.Empty)
+                  Assert.True(Line.Field(f, "StopRecursive"))
+                  Line.SetField(f, "StopRecursive", False)
+                  f.Close()
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TheSchemaWindowFollowsTheProtocolAndOpensAgainAfterClose()
         RunUi(Sub()
                   Dim f As formBasePkt = MainForm()

@@ -19,7 +19,14 @@ Public Class PortTests
                       Assert.False(port.SelectedPort.IsOpen)
                       dialog.DisplayComPorts(port, False, formBasePkt.typeSerial.locale)
                       Assert.Equal(115200, dialog.cmbBitRate.SelectedItem)
+
+                      ' The chosen handshake is kept for the next start.
+                      dialog.cmbPort.SelectedItem = Line.PortName
+                      dialog.cmbHandshaking.SelectedItem = IO.Ports.Handshake.XOnXOff
+                      Line.Handler(dialog, "btnOK_Click", dialog.btnOK, EventArgs.Empty)
                       f.Close()
+                      Assert.Equal(IO.Ports.Handshake.XOnXOff, GalreTor.My.MySettings.Default.LocalHandShake)
+                      GalreTor.My.MySettings.Default.Reset()
                   End Using
               End Sub)
     End Sub
