@@ -100,8 +100,10 @@ Partial Public Class formBasePkt
                     nota = 1
                 End Try
 
-                ' Caps the step at 10, so at most 4000 Hz is shown and N9 is sent.
+                ' Caps the step at 10, so at most 4000 Hz is shown and N9 is sent, and keeps it at
+                ' least 1 (400 Hz, N0).
                 If nota > 10 Then nota = 10
+                If nota < 1 Then nota = 1
 
                 txtFreqNota.Text = (nota * 400).ToString
                 nota = nota - 1

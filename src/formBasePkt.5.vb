@@ -170,12 +170,14 @@ Partial Public Class formBasePkt
                                             ' single space.
                                             If txtArea.Text = "" Then amin = "-"
 
-                                            ' Empty or non-numeric text throws here, as does a
-                                            ' non-numeric code area above. The outer Catch then
-                                            ' resets caseStatusIO and skips writeDone and
+                                            ' Empty text keeps 0. Non-numeric text throws here, as
+                                            ' does a non-numeric code area above. The outer Catch
+                                            ' then resets caseStatusIO and skips writeDone and
                                             ' EnableUpload.
-                                            Dim scaling As Single = CSng(txtFTX1.Text)
-                                            Dim sernum As Integer = CInt(txtSerialProduct.Text)
+                                            Dim scaling As Single = 0
+                                            If txtFTX1.Text <> "" Then scaling = CSng(txtFTX1.Text)
+                                            Dim sernum As Integer = 0
+                                            If txtSerialProduct.Text <> "" Then sernum = CInt(txtSerialProduct.Text)
                                             ' r chooses between updating the record found by Ident
                                             ' and inserting a new one.
                                             If r Then
@@ -188,11 +190,11 @@ Partial Public Class formBasePkt
                                     End If
 
                                 End If
-                            End If 'end write
 
-                            WrWarn("SCRITTURA PARAMETRI TERMINATA." & ChrW(13) & ChrW(10) & _
-                                   "...ATTENDERE IL RESET PER RIAVVIO DEL POCKET...")
-                            Me.WriteOK = True
+                                WrWarn("SCRITTURA PARAMETRI TERMINATA." & ChrW(13) & ChrW(10) & _
+                                       "...ATTENDERE IL RESET PER RIAVVIO DEL POCKET...")
+                                Me.WriteOK = True
+                            End If 'end write
                         Else
                             MsgBox("Comando non eseguito!  Riprovare.", vbOKOnly, "Attenzione")
                             RemoveHandler TimerWrParam.Elapsed, AddressOf TimerWrParam_Elapsed

@@ -513,7 +513,7 @@ Partial Class formBasePkt
         Me.txtInService.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtInService.Location = New System.Drawing.Point(910, 172)
         Me.txtInService.Margin = New System.Windows.Forms.Padding(4)
-        Me.txtInService.MaxLength = 4
+        Me.txtInService.MaxLength = 5
         Me.txtInService.Name = "txtInService"
         Me.txtInService.Size = New System.Drawing.Size(89, 20)
         Me.txtInService.TabIndex = 176

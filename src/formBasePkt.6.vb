@@ -63,9 +63,9 @@ Partial Public Class formBasePkt
                 Array.Copy(buf, ixsource, tmpbuf, 0, 4) : ixsource += 4
                 .IDENT = BitConverter.ToUInt32(tmpbuf, 0)
                 Array.Copy(buf, ixsource, tmpbuf, 0, 16) : ixsource += 16
-                ' DATAPROD is at offset 24. UTF8.GetString decodes every byte of the array passed
-                ' in and keeps NUL bytes as characters; nothing here trims them.
-                .DATAPROD = System.Text.Encoding.UTF8.GetString(tmpbuf)
+                ' DATAPROD is at offset 24. Each text field decodes only the bytes just copied,
+                ' and keeps NUL bytes as characters; nothing here trims them.
+                .DATAPROD = System.Text.Encoding.UTF8.GetString(tmpbuf, 0, 16)
                 Array.Copy(buf, ixsource, tmpbuf, 0, 4) : ixsource += 4
                 .CODICE = BitConverter.ToUInt32(tmpbuf, 0)
                 Array.Copy(buf, ixsource, tmpbuf, 0, 2) : ixsource += 2
@@ -171,23 +171,23 @@ Partial Public Class formBasePkt
                 ' Text fields start at offset 580: PASSWORD 6 bytes, APN 40, PIN 6, SERVER1 and
                 ' SERVER2 40 each, TELEF1..4 20 each, ending at 792.
                 Array.Copy(buf, ixsource, tmpbuf, 0, 6) : ixsource += 6
-                .PASSWORD = System.Text.Encoding.UTF8.GetString(tmpbuf)
+                .PASSWORD = System.Text.Encoding.UTF8.GetString(tmpbuf, 0, 6)
                 Array.Copy(buf, ixsource, tmpbuf, 0, 40) : ixsource += 40
-                .APN = System.Text.Encoding.UTF8.GetString(tmpbuf)
+                .APN = System.Text.Encoding.UTF8.GetString(tmpbuf, 0, 40)
                 Array.Copy(buf, ixsource, tmpbuf, 0, 6) : ixsource += 6
-                .PIN = System.Text.Encoding.UTF8.GetString(tmpbuf)
+                .PIN = System.Text.Encoding.UTF8.GetString(tmpbuf, 0, 6)
                 Array.Copy(buf, ixsource, tmpbuf, 0, 40) : ixsource += 40
-                .SERVER1 = System.Text.Encoding.UTF8.GetString(tmpbuf)
+                .SERVER1 = System.Text.Encoding.UTF8.GetString(tmpbuf, 0, 40)
                 Array.Copy(buf, ixsource, tmpbuf, 0, 40) : ixsource += 40
-                .SERVER2 = System.Text.Encoding.UTF8.GetString(tmpbuf)
+                .SERVER2 = System.Text.Encoding.UTF8.GetString(tmpbuf, 0, 40)
                 Array.Copy(buf, ixsource, tmpbuf, 0, 20) : ixsource += 20
-                .TELEF1 = System.Text.Encoding.UTF8.GetString(tmpbuf)
+                .TELEF1 = System.Text.Encoding.UTF8.GetString(tmpbuf, 0, 20)
                 Array.Copy(buf, ixsource, tmpbuf, 0, 20) : ixsource += 20
-                .TELEF2 = System.Text.Encoding.UTF8.GetString(tmpbuf)
+                .TELEF2 = System.Text.Encoding.UTF8.GetString(tmpbuf, 0, 20)
                 Array.Copy(buf, ixsource, tmpbuf, 0, 20) : ixsource += 20
-                .TELEF3 = System.Text.Encoding.UTF8.GetString(tmpbuf)
+                .TELEF3 = System.Text.Encoding.UTF8.GetString(tmpbuf, 0, 20)
                 Array.Copy(buf, ixsource, tmpbuf, 0, 20) : ixsource += 20
-                .TELEF4 = System.Text.Encoding.UTF8.GetString(tmpbuf)
+                .TELEF4 = System.Text.Encoding.UTF8.GetString(tmpbuf, 0, 20)
                 Array.Copy(buf, ixsource, tmpbuf, 0, 4) : ixsource += 4
                 ' BITMAPGPRS is at offset 792, followed by sixteen 2-byte words from WAITIP to
                 ' TRETRY, ending at 828.
@@ -226,9 +226,9 @@ Partial Public Class formBasePkt
                 .TRETRY = BitConverter.ToUInt16(tmpbuf, 0)
                 ' The ports are kept as 6 bytes of text, not as numbers, at offsets 828 and 834.
                 Array.Copy(buf, ixsource, tmpbuf, 0, 6) : ixsource += 6
-                .PORT_SRV1 = System.Text.Encoding.UTF8.GetString(tmpbuf)
+                .PORT_SRV1 = System.Text.Encoding.UTF8.GetString(tmpbuf, 0, 6)
                 Array.Copy(buf, ixsource, tmpbuf, 0, 6) : ixsource += 6
-                .PORT_SRV2 = System.Text.Encoding.UTF8.GetString(tmpbuf)
+                .PORT_SRV2 = System.Text.Encoding.UTF8.GetString(tmpbuf, 0, 6)
                 Array.Copy(buf, ixsource, tmpbuf, 0, 2) : ixsource += 2
                 ' Nine 2-byte battery and LED words run from offset 840 to 858, then DUTYCYCLE and
                 ' CYCLEBUSY take 4 bytes each.

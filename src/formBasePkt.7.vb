@@ -614,6 +614,7 @@ Partial Public Class formBasePkt
                     InitcbSwitch(False)
 
             End Select
+            Return True
 
         Catch ex As Exception
             Return False

@@ -54,11 +54,12 @@ Partial Public Class formBasePkt
                     Msg = Msg.Insert(5, "-")
                     '
                     Me.cbModel.SelectedIndex = Me.cbModel.FindString(Msg)
-                    ' If FindString finds no match, SelectedIndex is -1. That does not fit the
-                    ' UInt32 Position, so the conversion throws and the rest of the screen is not
-                    ' filled.
-                    Position = cbModel.SelectedIndex
-                    Msg = cbModel.Items(Position).ToString
+                    ' If FindString finds no match, SelectedIndex is -1 and the device shows the
+                    ' model's own name.
+                    If cbModel.SelectedIndex >= 0 Then
+                        Position = cbModel.SelectedIndex
+                        Msg = cbModel.Items(Position).ToString
+                    End If
                     '
                     Me.txtDevice.Text = Msg
                     Me.txtInputNumber.Text = .NUMEROPULSANTI.ToString
@@ -101,7 +102,7 @@ Partial Public Class formBasePkt
 
                     'Note Alte/Note Basse
                     Me.txtCodeRep.Text = .CODICEREP.ToString
-                    Msg = .FREQUENZATX_CH2.ToString
+                    Msg = .FREQUENZATX_CH2.ToString.PadLeft(3, "0"c)
                     Me.txtFTX2.Text = Msg.Substring(0, 3) + ","
                     Msg = Msg.Substring(3)
                     Me.txtFTX2.Text += Msg
@@ -342,7 +343,10 @@ Partial Public Class formBasePkt
                         End If
 
                     End If
-                    ' Any LED option set on the device clears chkNoLed.
+                    ' Any LED option set on the device clears chkNoLed; the others are cleared first.
+                    Me.chkFlickFlick.Checked = False
+                    Me.chkFlickNormal.Checked = False
+                    Me.chkLampOn.Checked = False
                     If .FLICK > 0 Then
                         Me.chkNoLed.Checked = False
                         Me.chkFlickFlick.Checked = True
@@ -529,8 +533,9 @@ Partial Public Class formBasePkt
 
         Catch ex As Exception
             ' Any exception ends the fill at that field. Controls set before it keep the new
-            ' values and the rest keep the old ones, with no message shown.
+            ' values and the rest keep the old ones, and the message says so.
             StopRecursive = False
+            MsgBox("Parametri caricati solo in parte." + Chr(13) + Chr(10) + ex.Message, MsgBoxStyle.Critical, "Attenzione")
         End Try
 
     End Sub

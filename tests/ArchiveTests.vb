@@ -57,7 +57,9 @@ Public Class ArchiveTests
                       Assert.True(WaitFor(Function() f.lbl_Warning.Text.Contains("SCRITTURA PARAMETRI TERMINATA")), f.lbl_Warning.Text)
                       Assert.Equal(1UI, archive.Count("4660"))
 
+                      ' An imported area with no frequency leaves the box empty; the record is still kept.
                       f.txtCode.Text = "78"
+                      f.txtFTX1.Text = ""
                       Line.Handler(f, "btnWrite_Click", f.btnWrite, EventArgs.Empty)
                       Assert.True(WaitFor(Function() f.lbl_Warning.Text.Contains("SCRITTURA PARAMETRI TERMINATA")), f.lbl_Warning.Text)
                       Assert.Equal(1UI, archive.Count("4660"))

@@ -22,6 +22,10 @@ Public Class ParameterTests
                       Assert.Equal("77", f.txtCode.Text)
                       Assert.Equal("600", f.txtPreTime1.Text)
                       Assert.Equal("02", f.txtFwVersion.Text)
+                      ' Each text field holds only its own bytes.
+                      Dim read As Parametri = Line.Field(f, "downloadedPar")
+                      Assert.Equal("admin" & ChrW(0), read.PASSWORD)
+                      Assert.Equal(New String(ChrW(0), 6), read.PORT_SRV1)
                       Assert.Equal("77", Cancelled(f, answer))
                       f.Close()
                   End Using
@@ -36,6 +40,26 @@ Public Class ParameterTests
         answer.Reply = DialogResult.No
         Return f.txtCode.Text
     End Function
+
+    <Fact>
+    Public Sub ARefusedWriteIsNotReportedAsDone()
+        RunUi(Sub()
+                  Using line As New Line(False), answer As New Answer(DialogResult.OK)
+                      Dim f As formBasePkt = Line.Connected()
+                      Line.Handler(f, "btnWrite_Click", f.btnWrite, EventArgs.Empty)
+                      Using far As New IO.FileStream("/tmp/galretor-test-line", IO.FileMode.Open)
+                          Dim refusal(13) As Byte
+                          refusal(0) = &HE9 : refusal(1) = &H9E : refusal(9) = Asc("N")
+                          far.Write(refusal, 0, refusal.Length) : far.Flush()
+                          Assert.True(WaitFor(Function() answer.Count > 0), "no message")
+                      End Using
+                      Pump(100)
+                      Assert.DoesNotContain("SCRITTURA PARAMETRI TERMINATA", f.lbl_Warning.Text)
+                      Assert.False(f.WriteOK)
+                      f.Close()
+                  End Using
+              End Sub)
+    End Sub
 
     <Fact>
     Public Sub ASilentPocketEndsTheReadWithAWarning()
@@ -83,7 +107,8 @@ Public Class ParameterTests
                           .CODECONTACTID(3) = 150 : .BITMAPFLAG = .BITMAPFLAG Or myGlobal.mkBitMapFlag1.mkVibraCall
                           .PULSANDMODE = 512 + 1 : .PKTARIPOSO = 2 : .TONO_CANALE1 = 5 : .IDENT = &H1234
                           .NUMSERIE = 4321 : .TEMPOFILTRAON(0) = 10 : .FTXRX_2 = 869550000 : .TEMPORIPRISTINO = 300
-                          .BATTERIARICARICA = 4100
+                          .BATTERIARICARICA = 4100 : .FREQUENZATX_CH2 = 0
+                          .BITMAPFLAG = .BITMAPFLAG And Not myGlobal.mkBitMapFlag1.mkLedOnNormalita
                       End With
                       Line.SetField(f, "downloadedPar", p)
                       Line.Handler(f, "InitTabPage", p)
@@ -91,6 +116,8 @@ Public Class ParameterTests
                       Assert.Contains("txtCode=321", shown)
                       Assert.Equal("4100", f.txtRicarica.Text)
                       Assert.Equal("3700", f.txtAllertaBatteria.Text)
+                      Assert.False(f.chkFlickNormal.Checked)
+                      Assert.True(f.txtInService.MaxLength >= "20000".Length)
 
                       Line.Handler(f, "btnWrite_Click", f.btnWrite, EventArgs.Empty)
                       Dim taken As Parametri = Line.Field(f, "changedPar")
@@ -98,6 +125,17 @@ Public Class ParameterTests
                       Line.SetField(f, "downloadedPar", taken)
                       Line.Handler(f, "InitTabPage", taken)
                       Assert.Equal(shown, Screen(f))
+
+                      ' A model the list lacks is shown by name and the rest still filled; a fill
+                      ' that stops says so.
+                      taken.MODEL = myGlobal.Model.FIXAeM433 : taken.BATTERIARICARICA = 4200
+                      Line.Handler(f, "InitTabPage", taken)
+                      Assert.Equal("FIXAe-M433", f.txtDevice.Text)
+                      Assert.Equal("4200", f.txtRicarica.Text)
+                      Assert.Equal(0, answer.Count)
+                      taken.MODEL = 99
+                      Line.Handler(f, "InitTabPage", taken)
+                      Assert.Equal(1, answer.Count)
                       f.Close()
                   End Using
               End Sub)
