@@ -81,6 +81,7 @@ Public Class clsOleDB
             End If
 
         Catch ex As Exception
+            con.Close()
             MsgBox(ex.Message, vbInformation, "Error")
         End Try
     End Function
@@ -129,6 +130,7 @@ Public Class clsOleDB
             End If
 
         Catch ex As Exception
+            con.Close()
             MsgBox(ex.Message, vbInformation, "Error")
         End Try
     End Function
@@ -241,7 +243,7 @@ Public Class clsOleDB
     Function DeleteRecord(connString As String, id As UInteger, tab As String) As Boolean
         Dim con As New OleDbConnection(connString)
         Dim cmd As New OleDbCommand()
-        Dim sql = "DELETE FROM " & tab & " WHERE YourID = id"
+        Dim sql = "DELETE FROM " & tab & " WHERE ID = @id"
 
         cmd.Parameters.Clear()
 
@@ -314,7 +316,7 @@ Public Class clsOleDB
 
     Public Function GetRecordsByID(connString As String, tab As String, id As UInteger) As BindingSource
 
-        Dim sql As String = "SELECT * FROM " & tab & " WHERE YourID = id"
+        Dim sql As String = "SELECT * FROM " & tab & " WHERE ID = @id"
         Dim con As New OleDbConnection(connString)
         Dim cmd As New OleDbCommand()
         Dim da As New OleDbDataAdapter
@@ -407,6 +409,7 @@ Public Class clsOleDB
                 trovato = True
             End While
             reader.Close()
+            con.Close()
             Return trovato
 
         Catch ex As Exception
@@ -457,8 +460,8 @@ Public Class clsOleDB
         End Try
     End Function
     ''' <summary>
-    ''' A DBNull in any column fails the implicit conversion and returns False. Arguments assigned
-    ''' before that column keep their new values.
+    ''' A DBNull in any column fails the implicit conversion and returns False, with the connection
+    ''' closed. Arguments assigned before that column keep their new values.
     ''' </summary>
     Public Function GetSingleRecordArea(connString As String, id As UInt64, tab As String, ByRef v1 As String, ByRef v2 As UInt32, ByRef v3 As String, _
                                         ByRef v4 As String, ByRef v5 As Integer, ByRef v6 As String, ByRef v7 As String, ByRef v8 As UInt32, ByRef v9 As Boolean, _
@@ -507,6 +510,7 @@ Public Class clsOleDB
             Return trovato
 
         Catch ex As Exception
+            con.Close()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Errore nella lettura del record!")
             Return False
         End Try

@@ -59,10 +59,12 @@ Public Class formHandleDB
         myret = ConnectDb()
 
         'Settaggio grafico
-        DataGridView1.Columns(1).Width = TextBox1.Width
-        DataGridView1.Columns(2).Width = TextBox1.Width
-        DataGridView1.Columns(5).Width = TextBox1.Width
-        DataGridView1.Columns(8).Width = TextBox1.Width
+        If myret Then
+            DataGridView1.Columns(1).Width = TextBox1.Width
+            DataGridView1.Columns(2).Width = TextBox1.Width
+            DataGridView1.Columns(5).Width = TextBox1.Width
+            DataGridView1.Columns(8).Width = TextBox1.Width
+        End If
 
         DataGridView1.Font = TextBox1.Font
 
@@ -117,7 +119,7 @@ Public Class formHandleDB
         If ((lblDB.Text <> "") And (tabSelect <> "")) Then
             DataGridView1.DataSource = Nothing
             connString = clsDB.CreateConnOledb(lblDB.Text)
-            ConnectDb = clsDB.ConnectMyDB(connString, tabSelect, DataGridView1)
+            ConnectDb = clsDB.ConnectMyDB(connString, tabSelect, DataGridView1) And DataGridView1.DataSource IsNot Nothing
             If ConnectDb = True Then
                 ConnectDb = SetDataGrid(tabSelect)
             End If
@@ -185,14 +187,15 @@ Public Class formHandleDB
         myuint = DataGridView1.Rows(myint).Cells(0).Value
         txtIdRecord.Text = myuint.ToString
 
+        ' An empty (null) cell shows as empty text.
         If tabSelect = "TabArea" Then
-            txtIdSelect.Text = DataGridView1.Rows(myint).Cells(1).Value
-            txtCodSelect.Text = DataGridView1.Rows(myint).Cells(2).Value
-            txtNote.Text = DataGridView1.Rows(myint).Cells(12).Value
+            txtIdSelect.Text = DataGridView1.Rows(myint).Cells(1).Value & ""
+            txtCodSelect.Text = DataGridView1.Rows(myint).Cells(2).Value & ""
+            txtNote.Text = DataGridView1.Rows(myint).Cells(12).Value & ""
         ElseIf tabSelect = "TabRadio" Then
-            txtIdSelect.Text = DataGridView1.Rows(myint).Cells(1).Value
-            txtCodSelect.Text = DataGridView1.Rows(myint).Cells(2).Value
-            txtNote.Text = DataGridView1.Rows(myint).Cells(7).Value
+            txtIdSelect.Text = DataGridView1.Rows(myint).Cells(1).Value & ""
+            txtCodSelect.Text = DataGridView1.Rows(myint).Cells(2).Value & ""
+            txtNote.Text = DataGridView1.Rows(myint).Cells(7).Value & ""
         End If
 
     End Sub
@@ -265,6 +268,7 @@ Public Class formHandleDB
         Dim i As Integer
         Dim ret As Boolean
 
+        If SelRow Is Nothing Then Exit Sub
         i = SelRow.Index
 
         ' The grid cell is updated before the database call. NoteArea and NoteDiInstallazione are
@@ -277,6 +281,9 @@ Public Class formHandleDB
             DataGridView1.Rows(i).Cells(7).Value = txtNote.Text
             ret = clsDB.UpdateColumn(connString, CULng(txtIdRecord.Text), tabSelect, "NoteDiInstallazione", txtNote.Text)
 
+        End If
+        If ret = False Then
+            MsgBox("Errore durante l'aggiornamento!")
         End If
     End Sub
 
@@ -308,11 +315,12 @@ Public Class formHandleDB
             Dim v11 As Boolean = False
             Dim v12 As String = ""
 
-            ' The area record is read by record ID. The event below is raised whatever ret is, so
-            ' on failure listeners receive the default values set above.
-            ret = clsDB.GetSingleRecordArea(connString, CULng(txtIdRecord.Text), tabSelect, v1, v2, v3, v4, v5, v6, v7, v8, v9, v10, v11, v12)
-
-            RaiseEvent evAreaAvailable(v1, v2, v3, v4, v5, v6, v7, v8, v9, v10, v11, v12)
+            ' The area record is read by record ID; an empty ID reads as 0. The event is raised
+            ' only when the read succeeds.
+            ret = clsDB.GetSingleRecordArea(connString, CULng(Val(txtIdRecord.Text)), tabSelect, v1, v2, v3, v4, v5, v6, v7, v8, v9, v10, v11, v12)
+            If ret = True Then
+                RaiseEvent evAreaAvailable(v1, v2, v3, v4, v5, v6, v7, v8, v9, v10, v11, v12)
+            End If
 
             ' The form closes on both branches, so a single import ends the dialog.
             Me.Close()
@@ -334,8 +342,8 @@ Public Class formHandleDB
         Dim mynumRec As UInteger = 0
 
         ' The record ID goes through CULng before being sent as text, so non-numeric input throws
-        ' here. The lookup column is "Ident".
-        ret = clsDB.CheckReadRecord(connString, CStr(CULng(txtIdRecord.Text)), tabSelect, mynumRec, "Ident")
+        ' here. The lookup column is "ID".
+        ret = clsDB.CheckReadRecord(connString, CStr(CULng(txtIdRecord.Text)), tabSelect, mynumRec, "ID")
         If ret = False Then
             MsgBox("Il record non esiste!")
         End If

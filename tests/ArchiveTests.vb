@@ -132,6 +132,13 @@ Public Class ArchiveTests
                       Assert.Equal("42", f.txtAreaCode.Text)
                       f.cbBanda.SelectedIndex = 0
                       Assert.Equal("160,500000", f.txtFTX1.Text)
+
+                      ' An area that cannot be read is not imported.
+                      db = ArchiveWindow(f, "btnAree_Click", f.btnAreeDB)
+                      db.txtIdRecord.Text = "999"
+                      f.txtAreaCode.Text = "42"
+                      Line.Handler(db, "btnRdRecord_Click", db.btnRdRecord, EventArgs.Empty)
+                      Assert.Equal("42", f.txtAreaCode.Text)
                       f.Close()
                   End Using
               End Sub)
@@ -144,16 +151,21 @@ Public Class ArchiveTests
                       Dim sql As New clsOleDB
                       sql.InsertNewRecord(archive.Conn, NTABPAR, "11", 1, "-", 0, 160.575, "p", "prima", 1)
                       sql.InsertNewRecord(archive.Conn, NTABPAR, "12", 2, "-", 0, 160.575, "p", "seconda", 2)
-                      sql.UpdateOrCreateRecordArea(archive.Conn, 0, NTABAREA, "Nord", 7, "pw", "", 0, "", "", 0, False, False, False, "area")
+                      sql.UpdateOrCreateRecordArea(archive.Conn, 0, NTABAREA, "Nord", 7, "pw", "", 0, "", "", 0, False, False, False, Nothing)
                       Dim f As formBasePkt = MainForm()
                       Dim db As formHandleDB = ArchiveWindow(f, "tstmcPar_Click", f.tstmcPar)
                       Assert.Equal(2, Rows(db))
                       Assert.Equal(1, db.cbTabel.SelectedIndex)
 
-                      db.cbTabel.SelectedIndex = 0
-                      Assert.Equal(1, Rows(db))
-                      Assert.Equal("Nord", db.DataGridView1.Rows(0).Cells(1).Value)
-                      db.cbTabel.SelectedIndex = 1
+                      Using answer As New Answer(DialogResult.OK)
+                          db.cbTabel.SelectedIndex = 0
+                          Assert.Equal(1, Rows(db))
+                          SelectRow(db, 0)
+                          Assert.Equal("Nord", db.txtIdSelect.Text)
+                          Assert.Equal("", db.txtNote.Text)
+                          db.cbTabel.SelectedIndex = 1
+                          Assert.Equal(0, answer.Count)
+                      End Using
 
                       SelectRow(db, 1)
                       Assert.Equal("12", db.txtIdSelect.Text)
@@ -161,6 +173,16 @@ Public Class ArchiveTests
                       Line.Handler(db, "btnSaveNote_Click", db.btnSaveNote, EventArgs.Empty)
                       Line.Handler(db, "btnConnectDB_Click", db.btnConnectDB, EventArgs.Empty)
                       Assert.Equal("cambiata", db.DataGridView1.Rows(1).Cells(7).Value)
+
+                      ' A record found by its ID; a note that is not saved says so.
+                      Using answer As New Answer(DialogResult.OK)
+                          SelectRow(db, 1)
+                          Line.Handler(db, "btnCheckRecord_Click", db.btnCheckRecord, EventArgs.Empty)
+                          Assert.Equal(0, answer.Count)
+                          db.txtIdRecord.Text = "999"
+                          Line.Handler(db, "btnSaveNote_Click", db.btnSaveNote, EventArgs.Empty)
+                          Assert.Equal(1, answer.Count)
+                      End Using
 
                       Using answer As New Answer(DialogResult.OK)
                           db.txtIdRecord.Text = "x"
@@ -174,6 +196,15 @@ Public Class ArchiveTests
                       Assert.Equal(0UI, archive.Count("11"))
                       Assert.Equal(1UI, archive.Count("12"))
                       db.Close()
+
+                      ' A table that cannot be opened is reported.
+                      Using answer As New Answer(DialogResult.OK)
+                          db = New formHandleDB(nameDB, "TabNessuna")
+                          db.Show()
+                          Pump(100)
+                          Assert.True(answer.Count > 0)
+                          db.Close()
+                      End Using
                       f.Close()
                   End Using
               End Sub)

@@ -61,27 +61,9 @@ Namespace Global.System.Data.OleDb
             Return New OleDbDataReader(ToSqlite().ExecuteReader())
         End Function
 
-        ''' <summary>
-        ''' As Jet does: every @name, and every name that is no keyword, table or column, is a
-        ''' parameter, and the parameters bind in the order they were added.
-        ''' </summary>
+        ''' <summary>As Jet does: every @name is a parameter, and they bind in the order they were added.</summary>
         Private Function ToSqlite() As SqliteCommand
-            Dim known As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {"SELECT", "FROM", "WHERE", "INSERT", "INTO", "VALUES", "UPDATE", "SET", "DELETE"}
-            Dim tables As New List(Of String)
-            Using reader = New SqliteCommand("SELECT name FROM sqlite_master WHERE type = 'table'", Connection.Sqlite).ExecuteReader()
-                While reader.Read()
-                    tables.Add(reader.GetString(0))
-                End While
-            End Using
-            For Each table As String In tables
-                known.Add(table)
-                Using reader = New SqliteCommand("PRAGMA table_info(""" & table & """)", Connection.Sqlite).ExecuteReader()
-                    While reader.Read()
-                        known.Add(reader.GetString(1))
-                    End While
-                End Using
-            Next
-            Dim sql As String = Regex.Replace(CommandText, "@?\b[A-Za-z_]\w*", Function(m) If(known.Contains(m.Value), m.Value, "?"))
+            Dim sql As String = Regex.Replace(CommandText, "@\w+", "?")
             Dim cmd As New SqliteCommand(sql, Connection.Sqlite)
             For Each value As Object In Parameters
                 Dim p As New SqliteParameter()
