@@ -92,6 +92,8 @@ Public NotInheritable Class AboutBox2
 
         gr.FillEllipse(mybrush, 16, 16, 20, 20) 'dimensione del cerchio (fill=con riempimento)
         gr.DrawEllipse(mypen, 16, 16, 20, 20)
+        mybrush.Dispose()
+        gr.Dispose()
 
     End Sub
 

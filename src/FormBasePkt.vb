@@ -19,7 +19,8 @@ Partial Public Class formBasePkt
 
 #Region "Variabili standard"
 
-    Public Const Password As String = "admin"
+    ''' <summary>The administrator password, from the program's settings (GalreTor.exe.config).</summary>
+    Public Shared ReadOnly Password As String = My.Settings.Password
     Private Const oneSecond As Integer = 1000
 
 #End Region

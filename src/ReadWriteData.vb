@@ -141,6 +141,7 @@ Public Class ReadWriteData
         ' and is stored low byte first.
         Buf(2) = ix2 Mod 256
         Buf(3) = ix2 \ 256
+        WriteEEPROM = True
 
     End Function
 
@@ -999,6 +1000,7 @@ Public Class ReadWriteData
         Buf(&H10) = &H1
         Buf(&H11) = &H8
         ix = 18
+        ReadParameters = True
 
     End Function
     ''' <summary>
@@ -1078,7 +1080,7 @@ Public Class ReadWriteData
 
     End Sub
 
-    Private Sub CalcolaCRC32(ByVal CRC32 As Long, ByVal Buffer As Byte())
+    Private Sub CalcolaCRC32(ByRef CRC32 As Long, ByVal Buffer As Byte())
 
         ' crc32Table must be filled by Inizializza first; otherwise the lookup below hits Nothing
         ' and throws.

@@ -188,10 +188,11 @@ Public Class formSerialMonitor
         ' The newest removalSize characters (half of maximumTextBoxLength) are copied through a
         ' temporary RichTextBox as RTF, so the Rx/Tx colours survive the trim. With 2000000 as the
         ' limit, about 1000000 characters are kept.
-        rtbMonitor.Select(rtbMonitor.TextLength - removalSize + 1, removalSize)
+        rtbMonitor.Select(rtbMonitor.TextLength - removalSize, removalSize)
         tempTextBox.Rtf = rtbMonitor.SelectedRtf
         rtbMonitor.Clear()
         rtbMonitor.Rtf = tempTextBox.Rtf
+        tempTextBox.Dispose()
         tempTextBox = Nothing
         ' Moving the caret to the end makes the next AppendText and ScrollToCaret continue at the
         ' bottom.
@@ -204,7 +205,7 @@ Public Class formSerialMonitor
 
     Private Sub btnPlus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPlus.Click
         ' RichTextBox accepts ZoomFactor only between 1/64 and 64.
-        If rtbMonitor.ZoomFactor >= 64 Then Exit Sub
+        If rtbMonitor.ZoomFactor + 0.2F >= 64 Then Exit Sub
         rtbMonitor.ZoomFactor += 0.2F
     End Sub
 
@@ -263,9 +264,9 @@ Public Class formSerialMonitor
         Dim encoding As Integer
         If txtValEncoding.Text <> "" Then
             ' Val takes the leading number, so "1252x" gives 1252 and text with no number gives 0.
-            ' A value beyond Integer range raises OverflowException from CInt, outside the Try.
-            encoding = CInt(Val(txtValEncoding.Text))
+            ' A value beyond Integer range is caught like an unknown code page.
             Try
+                encoding = CInt(Val(txtValEncoding.Text))
                 ' An unknown code page is caught, and en keeps its previous encoding.
                 en = System.Text.Encoding.GetEncoding(encoding)
             Catch ex As Exception

@@ -61,6 +61,22 @@ Public Class FormTests
     End Sub
 
     <Fact>
+    Public Sub TheLastLedPatternBlinksWhiteAndFuchsia()
+        RunUi(Sub()
+                  Dim box As AboutBox2 = GalreTor.My.MyProject.Forms.AboutBox2
+                  box.Show()
+                  box.rb7.Checked = True
+                  Dim colours As New List(Of String)
+                  For i As Integer = 1 To 3
+                      Line.Handler(box, "TimerColor_Tick", box.TimerColor, EventArgs.Empty)
+                      colours.Add(Line.Field(box, "ired") & "," & Line.Field(box, "igreen") & "," & Line.Field(box, "iblue"))
+                  Next
+                  Assert.Equal({"255,255,255", "0,0,0", "249,132,229"}, colours)
+                  box.Close()
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AFirmwareFileMadeAsTheReadmeSaysDecryptsOnlyWithItsKey()
         Dim hex As String = ":10000000000102030405060708090A0B0C0D0E0F78" & vbCrLf & ":00000001FF" & vbCrLf
         IO.File.WriteAllText("/tmp/galretor-fw.hex", hex)
