@@ -460,8 +460,9 @@ Public Class clsOleDB
         End Try
     End Function
     ''' <summary>
-    ''' A DBNull in any column fails the implicit conversion and returns False, with the connection
-    ''' closed. Arguments assigned before that column keep their new values.
+    ''' A DBNull in a text column gives empty text. In any other column it fails the implicit
+    ''' conversion and returns False, with the connection closed. Arguments assigned before that
+    ''' column keep their new values.
     ''' </summary>
     Public Function GetSingleRecordArea(connString As String, id As UInt64, tab As String, ByRef v1 As String, ByRef v2 As UInt32, ByRef v3 As String, _
                                         ByRef v4 As String, ByRef v5 As Integer, ByRef v6 As String, ByRef v7 As String, ByRef v8 As UInt32, ByRef v9 As Boolean, _
@@ -489,18 +490,18 @@ Public Class clsOleDB
             Dim trovato As Boolean = False
 
             While reader.Read()
-                v1 = reader("NomeArea")
+                v1 = reader("NomeArea") & ""
                 v2 = reader("CodiceArea")
-                v3 = reader("MyPassword")
-                v4 = reader("Banda")
+                v3 = reader("MyPassword") & ""
+                v4 = reader("Banda") & ""
                 v5 = reader("IndiceBanda")
-                v6 = reader("FrequenzaTx")
-                v7 = reader("PassoCanale")
+                v6 = reader("FrequenzaTx") & ""
+                v7 = reader("PassoCanale") & ""
                 v8 = reader("VelocitaTx")
                 v9 = reader("UseGeneric")
                 v10 = reader("UseSafe")
                 v11 = reader("UseSos")
-                v12 = reader("NoteArea")
+                v12 = reader("NoteArea") & ""
                 trovato = True
                 ' Only the first matching row is read.
                 Exit While

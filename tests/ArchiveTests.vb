@@ -151,7 +151,7 @@ Public Class ArchiveTests
                       Dim sql As New clsOleDB
                       sql.InsertNewRecord(archive.Conn, NTABPAR, "11", 1, "-", 0, 160.575, "p", "prima", 1)
                       sql.InsertNewRecord(archive.Conn, NTABPAR, "12", 2, "-", 0, 160.575, "p", "seconda", 2)
-                      sql.UpdateOrCreateRecordArea(archive.Conn, 0, NTABAREA, "Nord", 7, "pw", "", 0, "", "", 0, False, False, False, Nothing)
+                      sql.UpdateOrCreateRecordArea(archive.Conn, 0, NTABAREA, "Nord", 7, "pw", "", 0, "160,500000", "", 0, False, False, False, Nothing)
                       Dim f As formBasePkt = MainForm()
                       Dim db As formHandleDB = ArchiveWindow(f, "tstmcPar_Click", f.tstmcPar)
                       Assert.Equal(2, Rows(db))
@@ -163,9 +163,11 @@ Public Class ArchiveTests
                           SelectRow(db, 0)
                           Assert.Equal("Nord", db.txtIdSelect.Text)
                           Assert.Equal("", db.txtNote.Text)
-                          db.cbTabel.SelectedIndex = 1
+                          Line.Handler(db, "btnRdRecord_Click", db.btnRdRecord, EventArgs.Empty)
+                          Assert.Equal("7", f.txtAreaCode.Text)
                           Assert.Equal(0, answer.Count)
                       End Using
+                      db = ArchiveWindow(f, "tstmcPar_Click", f.tstmcPar)
 
                       SelectRow(db, 1)
                       Assert.Equal("12", db.txtIdSelect.Text)
