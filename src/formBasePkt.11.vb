@@ -511,15 +511,7 @@ Partial Public Class formBasePkt
                 Loop Until myIndx > 1535                    'Smaller data packets (1536) to let time to the MCU to write in FLAsh
                 ' An empty block is stepped over in the same order as a sent one, so block 8 still
                 ' follows the last block.
-                If Myend = False Then
-                    If BloccoFlash = 8 Then
-                        BloccoFlash = lastBlock
-                    Else
-                        BloccoFlash = BloccoFlash + 1
-                        If BloccoFlash > 4 And BloccoFlash < 8 Then BloccoFlash = 9
-                        If BloccoFlash = lastBlock Then BloccoFlash = 8
-                    End If
-                End If
+                If Myend = False Then NextBlock()
                 'Controllo per l'avanzamento della progressbar in fase di caricamento
                 If BloccoFlash = lastBlock - 1 Then
                     RefrProgBar(ProgressBar1, lastBlock)
@@ -576,17 +568,7 @@ Partial Public Class formBasePkt
             TimerWrFlash.Interval = 12000
             SerialPortLocal.WriteToComPort(uploadFW, 6 + 1536 + 4)      'Invio del singolo blocco dati a seriale.
             sentBlock = BloccoFlash
-            ' Blocks are not sent in index order. After 4 the index jumps to 9 and runs up to
-            ' lastBlock - 1. On reaching lastBlock it goes back to 8, and after 8 it becomes
-            ' lastBlock, which ends the upload on the next call. With lastBlock = 12 the order is
-            ' 0, 1, 2, 3, 4, 9, 10, 11, 8. Blocks 5 to 7 are never sent.
-            If BloccoFlash = 8 Then
-                BloccoFlash = lastBlock
-            Else
-                BloccoFlash = BloccoFlash + 1
-                If BloccoFlash > 4 And BloccoFlash < 8 Then BloccoFlash = 9
-                If BloccoFlash = lastBlock Then BloccoFlash = 8
-            End If
+            NextBlock()
             ' The label shows the index of the next block to send, not the one just sent.
             WrLbl(BloccoFlash.ToString)
         Catch ex As Exception
@@ -594,6 +576,22 @@ Partial Public Class formBasePkt
             RestoreDefault()
             Exit Sub
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Blocks are not sent in index order. After 4 the index jumps to 9 and runs up to
+    ''' lastBlock - 1. On reaching lastBlock it goes back to 8, and after 8 it becomes lastBlock,
+    ''' which ends the upload on the next call. With lastBlock = 12 the order is 0, 1, 2, 3, 4, 9,
+    ''' 10, 11, 8. Blocks 5 to 7 are never sent.
+    ''' </summary>
+    Private Sub NextBlock()
+        If BloccoFlash = 8 Then
+            BloccoFlash = lastBlock
+        Else
+            BloccoFlash = BloccoFlash + 1
+            If BloccoFlash > 4 And BloccoFlash < 8 Then BloccoFlash = 9
+            If BloccoFlash = lastBlock Then BloccoFlash = 8
+        End If
     End Sub
 
     ''' <summary>
