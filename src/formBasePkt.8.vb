@@ -2,7 +2,6 @@ Imports System.Runtime.Serialization.Formatters.Binary
 Imports System.IO.Ports
 Imports System.IO.File
 Imports System.Runtime.InteropServices
-Imports PKTTYPE
 
 Partial Public Class formBasePkt
     Inherits System.Windows.Forms.Form

@@ -1,6 +1,4 @@
 Imports System.IO.Ports
-Imports GalreTor.Mix
-Imports GalreTor.SerialIO
 Imports System.Drawing.Printing
 Imports System.Drawing
 Imports System.Windows.Forms
