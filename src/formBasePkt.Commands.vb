@@ -5,7 +5,7 @@ Imports System.Globalization
 Partial Public Class formBasePkt
     Inherits System.Windows.Forms.Form
 
-    Public Sub GetPar_Event(ByVal v1 As String, ByVal v2 As UInt32, ByVal v3 As String, ByVal v4 As String, ByVal v5 As Integer, ByVal v6 As String, ByVal v7 As String, ByVal v8 As UInt32, ByVal v9 As Boolean, ByVal v10 As Boolean, ByVal v11 As Boolean, v12 As String) Handles evDB.evAreaAvailable
+    Public Sub GetArea_Event(ByVal areaName As String, ByVal areaCode As UInt32, ByVal areaPassword As String, ByVal bandName As String, ByVal bandIndex As Integer, ByVal txFrequency As String, ByVal channelStep As String, ByVal txSpeed As UInt32, ByVal useGeneric As Boolean, ByVal useSafe As Boolean, ByVal useSos As Boolean, areaNote As String) Handles evDB.evAreaAvailable
         Dim t As Boolean = True
         Dim ch As Boolean = False
 
@@ -16,17 +16,17 @@ Partial Public Class formBasePkt
             ' Indices 0-1 and 2-4 form two band groups, and 5 stands alone. A band outside the
             ' current group blocks the load, while a different index inside the same group only
             ' warns.
-            Case 0, 1 : If (v5 <> 0) And (v5 <> 1) Then t = False
-                If cbBanda.SelectedIndex <> v5 Then ch = True
+            Case 0, 1 : If (bandIndex <> 0) And (bandIndex <> 1) Then t = False
+                If cbBanda.SelectedIndex <> bandIndex Then ch = True
 
-            Case 2, 3, 4 : If (v5 <> 2) And (v5 <> 3) And (v5 <> 4) Then t = False
-                If cbBanda.SelectedIndex <> v5 Then ch = True
+            Case 2, 3, 4 : If (bandIndex <> 2) And (bandIndex <> 3) And (bandIndex <> 4) Then t = False
+                If cbBanda.SelectedIndex <> bandIndex Then ch = True
 
-            Case 5 : If v5 <> 5 Then t = False
+            Case 5 : If bandIndex <> 5 Then t = False
 
             ' When the current selection matches no group (for example, nothing selected yet), the
             ' area's band is taken as it is, without checks.
-            Case Else : cbBanda.SelectedIndex = v5
+            Case Else : cbBanda.SelectedIndex = bandIndex
         End Select
 
         If Not t Then
@@ -43,22 +43,22 @@ Partial Public Class formBasePkt
                    "Controllare che le impostazioni corrispondano" & vbCrLf & _
                    "alle esigenze di programmazione!", MsgBoxStyle.OkOnly, "Attenzione")
         End If
-        txtAreaCode.Text = v2.ToString
-        txtPassword.Text = v3
-        txtFTX1.Text = v6
-        ' The spacing radio is chosen by matching its caption to v7. If no caption matches, the
-        ' previous choice stays.
-        If rb625.Text = v7 Then rb625.Checked = True
-        If rb125.Text = v7 Then rb125.Checked = True
-        If rb25.Text = v7 Then rb25.Checked = True
-        If rb50.Text = v7 Then rb50.Checked = True
+        txtAreaCode.Text = areaCode.ToString
+        txtPassword.Text = areaPassword
+        txtFTX1.Text = txFrequency
+        ' The spacing radio is chosen by matching its caption to channelStep. If no caption
+        ' matches, the previous choice stays.
+        If rb625.Text = channelStep Then rb625.Checked = True
+        If rb125.Text = channelStep Then rb125.Checked = True
+        If rb25.Text = channelStep Then rb25.Checked = True
+        If rb50.Text = channelStep Then rb50.Checked = True
 
-        cbBanda.SelectedIndex = v5
-        txtSpeed.Text = v8.ToString
+        cbBanda.SelectedIndex = bandIndex
+        txtSpeed.Text = txSpeed.ToString
         chkForGeneric.Checked = False : chkForSafe.Checked = False : chkForSos.Checked = False
-        If v9 Then chkForGeneric.Checked = True
-        If v10 Then chkForSafe.Checked = True
-        If v11 Then chkForSos.Checked = True
+        If useGeneric Then chkForGeneric.Checked = True
+        If useSafe Then chkForSafe.Checked = True
+        If useSos Then chkForSos.Checked = True
 
         ' cbUserBand gets the position of the band within its group: 3 gives 1, 4 gives 2, 5 gives
         ' 0.

@@ -560,7 +560,7 @@ Partial Public Class formBasePkt
             Case 2
                 localPar.FREQUENZATX_CH1 = 460500000
                 ' The low byte of BANDA_DELTA1 is the band index, e.g. 258 And &HFF = 2.
-                ' GetPar_Event groups records by that byte.
+                ' GetArea_Event groups records by that byte.
                 localPar.BANDA_DELTA1 = 258
                 Me.rb125.Checked = True
                 Me.chkMulti.Visible = False
