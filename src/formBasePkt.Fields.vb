@@ -75,12 +75,12 @@ Partial Public Class formBasePkt
     Private SerialPortLocal As New clsComPort
 
     Private saveLocalBitRate As Integer = 19200
-    Private saveLocaldHandshake As IO.Ports.Handshake = IO.Ports.Handshake.None
+    Private saveLocalHandshake As IO.Ports.Handshake = IO.Ports.Handshake.None
     Private saveLocalPortName As String = ""
     Private saveOldLocalPort As String = ""
 
     Private saveModemBitRate As Integer = 19200
-    Private saveModemdHandshake As IO.Ports.Handshake = IO.Ports.Handshake.None
+    Private saveModemHandshake As IO.Ports.Handshake = IO.Ports.Handshake.None
     Private saveModemPortName As String = ""
     Private saveOldModemPort As String = ""
 

@@ -433,7 +433,7 @@ Partial Public Class formBasePkt
                     SerialPortLocal.SelectedPort.Parity = Parity.None
 
                     saveLocalBitRate = SerialPortLocal.SelectedPort.BaudRate
-                    saveLocaldHandshake = SerialPortLocal.SelectedPort.Handshake
+                    saveLocalHandshake = SerialPortLocal.SelectedPort.Handshake
                     saveLocalPortName = SerialPortLocal.SelectedPort.PortName
                     savedStartupLocal = openStup
 
@@ -500,7 +500,7 @@ Partial Public Class formBasePkt
                     SerialPortGsm.SelectedPort.Handshake = userHandshake
 
                     saveModemBitRate = SerialPortGsm.SelectedPort.BaudRate
-                    saveModemdHandshake = SerialPortGsm.SelectedPort.Handshake
+                    saveModemHandshake = SerialPortGsm.SelectedPort.Handshake
                     saveModemPortName = SerialPortGsm.SelectedPort.PortName
                     savedStartupGsm = openStup
 
@@ -551,14 +551,14 @@ Partial Public Class formBasePkt
 
         My.Settings.LocalComPort = saveLocalPortName
         My.Settings.LocalBitRate = saveLocalBitRate
-        My.Settings.LocalHandShake = saveLocaldHandshake
+        My.Settings.LocalHandShake = saveLocalHandshake
 
         My.Settings.LocalOpenComOnStartUp = savedStartupLocal
 
 
         My.Settings.ModemComPort = saveModemPortName
         My.Settings.ModemBitRate = saveModemBitRate
-        My.Settings.ModemHandshake = saveModemdHandshake
+        My.Settings.ModemHandshake = saveModemHandshake
         My.Settings.ModemOpenComOnStartup = savedStartupGsm
 
 
@@ -571,14 +571,14 @@ Partial Public Class formBasePkt
 
         saveLocalPortName = My.Settings.LocalComPort
         saveLocalBitRate = My.Settings.LocalBitRate
-        saveLocaldHandshake = My.Settings.LocalHandShake
+        saveLocalHandshake = My.Settings.LocalHandShake
 
         savedStartupLocal = My.Settings.LocalOpenComOnStartUp
 
 
         saveModemPortName = My.Settings.ModemComPort
         saveModemBitRate = My.Settings.ModemBitRate
-        saveModemdHandshake = My.Settings.ModemHandshake
+        saveModemHandshake = My.Settings.ModemHandshake
         savedStartupGsm = My.Settings.ModemOpenComOnStartup
 
     End Sub
