@@ -398,9 +398,9 @@ Partial Public Class formBasePkt
 
         If nDataTx > 0 Then
             lbl_Warning.Text = "Richiesta di lettura parametri di collaudo"
-            ' caseStatusIO 8 is set only when a request was actually built and sent. The 2 s timer
-            ' is started either way.
-            caseStatusIO = 8
+            ' caseStatusIO waitEeprom is set only when a request was actually built and sent. The 2 s
+            ' timer is started either way.
+            caseStatusIO = StatusIO.waitEeprom
             SerialPortLocal.WriteToComPort(TxBuf, nDataTx)
         End If
         TimerTORead.Interval = oneSecond * 2
@@ -626,9 +626,9 @@ Partial Public Class formBasePkt
         retval = rwd.WriteEEPROM(changedEEPROM, TxBuf, nDataTx)
         If nDataTx > 0 Then
             SerialPortLocal.WriteToComPort(TxBuf, nDataTx)
-            ' caseStatusIO 9 is set only when a write frame was built and sent. The 2 s timer
-            ' below starts either way.
-            caseStatusIO = 9
+            ' caseStatusIO waitAckWriteEeprom is set only when a write frame was built and sent. The
+            ' 2 s timer below starts either way.
+            caseStatusIO = StatusIO.waitAckWriteEeprom
         End If
         WriteOK = False : writeDone = False
 

@@ -98,16 +98,16 @@ Partial Public Class formBasePkt
             ' 0 idle, 2 parameter read, 3 and 5 parameter write, 8 EEPROM read, 9 EEPROM write.
             ' Each finished case returns to 0.
             Select Case Me.caseStatusIO
-                Case 0
+                Case StatusIO.null
                     If buf.Length > 0 Then
                         stringa = System.Text.Encoding.UTF8.GetString(buf)
                     End If
                     'writing 
-                Case 9
+                Case StatusIO.waitAckWriteEeprom
                     ' Fewer than 14 bytes leave caseStatusIO unchanged, so a later call still
                     ' lands in this case. Any reply of 14 or more bytes ends the write, accepted
                     ' or not.
-                    If buf.Length >= 14 Then
+                    If buf.Length >= LngMsg.lAck Then
                         If buf(0) = 233 And buf(1) = 158 Then
                             If buf(9) <> 79 Then
                                 MsgBox("Scrittura eeprom fallita.  Riprovare.", vbOKOnly, "Attenzione")
@@ -120,12 +120,12 @@ Partial Public Class formBasePkt
                         End If
                         writeDone = True
                         EnableUpload()
-                        caseStatusIO = 0
+                        caseStatusIO = StatusIO.null
                     End If
 
-                Case 3, 5
+                Case StatusIO.waitack, StatusIO.waitackWritePar
                     'attendere almeno 14 byte
-                    If buf.Length >= 14 Then
+                    If buf.Length >= LngMsg.lAck Then
                         'se primo byte e secondo vale 233,158 è la risposta
                         If buf(0) = 233 And buf(1) = 158 Then
                             If buf(9) <> 79 Then
@@ -153,8 +153,8 @@ Partial Public Class formBasePkt
                                     If CloseDB.Invoke Then
                                         If parstring IsNot Nothing Then
                                             Dim cnt2 As New clsOleDB
-                                            Dim connstr As String = cnt2.CreateConnOledb("PktDBRadio.mdb")
-                                            nametab = "TabRadio"
+                                            Dim connstr As String = cnt2.CreateConnOledb(nameDB)
+                                            nametab = NTABPAR
                                             Dim primarykey As UInteger = 0
                                             Dim Ident As String = myId.Invoke 'campo testuale
                                             r = cnt2.CheckReadRecord(connstr, Ident, nametab, primarykey, "Ident")
@@ -202,14 +202,14 @@ Partial Public Class formBasePkt
                         End If
                         writeDone = True
                         EnableUpload()
-                        caseStatusIO = 0
+                        caseStatusIO = StatusIO.null
 
                     End If
 
-                Case 8  'lettura eeprom TOOLBUTTON
+                Case StatusIO.waitEeprom  'lettura eeprom TOOLBUTTON
                     ' The read ends and returns to idle even when fewer than 256 bytes arrived;
                     ' ReadOK is then left as it was.
-                    If buf.Length >= 256 Then
+                    If buf.Length >= LngMsg.lEep Then
                         ricevuti = CopyEepromToMyObject(buf, downloadedEEPROM, 14)
                         eepromReaded = True
                         WrWarn("Lettura eeprom completata!")
@@ -217,12 +217,12 @@ Partial Public Class formBasePkt
                     End If
                     readDone = True
                     EnableUpload()
-                    caseStatusIO = 0
+                    caseStatusIO = StatusIO.null
 
-                Case 2  'lettura parametri READ BUTTON
+                Case StatusIO.waitparam  'lettura parametri READ BUTTON
                     ' A short buffer still ends the read and sets connected, without touching
                     ' ReadOK or the fields.
-                    If buf.Length >= 1000 Then
+                    If buf.Length >= LngMsg.lPar Then
                         Dim Owner As Boolean = False
                         Dim Firm() As Byte
                         ' ReDim Firm(50) gives 51 bytes, but only 35 are filled, from buf(4) to
@@ -279,7 +279,7 @@ Partial Public Class formBasePkt
                     readDone = True
                     connected = True
                     EnableUpload()
-                    caseStatusIO = 0
+                    caseStatusIO = StatusIO.null
             End Select
             ' The raw buffer goes to WriteRequest only while the monitor form is not disposed.
             If evMonitor.IsDisposed = False Then
@@ -291,7 +291,7 @@ Partial Public Class formBasePkt
             SerialPortLocal.LockReceive = False
         Catch ex As Exception
             SerialPortLocal.LockReceive = False
-            caseStatusIO = 0
+            caseStatusIO = StatusIO.null
             ' BloccoFlash equal to 255 suppresses the error message; caseStatusIO is reset either
             ' way.
             If BloccoFlash <> 255 Then

@@ -65,7 +65,7 @@ Partial Public Class formBasePkt
     Private WithEvents evSchema As New formSchema
     Private WithEvents evMonitor As New formSerialMonitor
     Private WithEvents evMyComSetting As New formPortSetting
-    Private WithEvents evDB As New formHandleDB("PktDBRadio.mdb", nametab)
+    Private WithEvents evDB As New formHandleDB(nameDB, nametab)
     Private WithEvents evArea As New formArea
 
 #End Region

@@ -791,14 +791,14 @@ Partial Public Class formBasePkt
                 evDB.WindowState = FormWindowState.Normal
                 evDB.BringToFront()
             Else
-                evDB = New formHandleDB("PktDBRadio.mdb", nametab)
+                evDB = New formHandleDB(nameDB, nametab)
                 evDB.WindowState = FormWindowState.Normal
                 evDB.Left = Me.Left + Me.Width + 2
                 evDB.Top = Me.Top
                 evDB.Show()
             End If
         Else
-            evDB = New formHandleDB("PktDBRadio.mdb", nametab)
+            evDB = New formHandleDB(nameDB, nametab)
             evDB.Show()
         End If
 
@@ -806,7 +806,7 @@ Partial Public Class formBasePkt
 
     'apro l'archivio
     Private Sub btnAree_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAreeDB.Click
-        FormDBActivate("TabArea")
+        FormDBActivate(NTABAREA)
     End Sub
 
     'apro editor aree
@@ -977,13 +977,13 @@ Partial Public Class formBasePkt
 #End Region
 
     Private Sub btnDB_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDB.Click
-        FormDBActivate("TabRadio")
+        FormDBActivate(NTABPAR)
     End Sub
     Private Sub tstmcPar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tstmcPar.Click
         FormDBActivate(NTABPAR)
     End Sub
     Private Sub tstmcAree_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tstmcAree.Click
-        FormDBActivate("TabArea")
+        FormDBActivate(NTABAREA)
     End Sub
 
 #End Region
@@ -993,7 +993,7 @@ Partial Public Class formBasePkt
     Public Sub GetPar_Event(ByRef mystr As String) Handles evDB.evParamAvailable
         ' Records of 1000 characters or fewer are rejected as malformed. Longer ones are converted
         ' to bytes with the system ANSI code page.
-        If Len(mystr) > 1000 Then
+        If Len(mystr) > LngMsg.lPar Then
             TxBuf = System.Text.Encoding.Default.GetBytes(mystr)
         Else
             WrWarn("IMPORTAZIONE PARAMETRI NON RIUSCITA." + Chr(13) + Chr(10) + "Il formato del record non è valido!")

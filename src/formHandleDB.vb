@@ -32,10 +32,10 @@ Public Class formHandleDB
             ' Setting SelectedIndex raises cbTabel_SelectedIndexChanged, which sets tabSelect
             ' again and connects. A name other than TabArea or TabRadio leaves the combo
             ' unselected, but tabSelect still holds that name.
-            If nametab = "TabArea" Then
+            If nametab = NTABAREA Then
                 cbTabel.SelectedIndex = 0
                 lblNomeIdent.Text = "Nome Area"
-            ElseIf nametab = "TabRadio" Then
+            ElseIf nametab = NTABPAR Then
                 cbTabel.SelectedIndex = 1
                 lblNomeIdent.Text = "Ident"
             End If
@@ -83,7 +83,7 @@ Public Class formHandleDB
 
         DataGridView1.Columns(0).Visible = False
 
-        If tabname = "TabRadio" Then
+        If tabname = NTABPAR Then
             DataGridView1.Columns(2).HeaderText = "Codice Pocket"
             DataGridView1.Columns(3).HeaderText = "Nome Area"
             DataGridView1.Columns(3).Visible = False
@@ -94,7 +94,7 @@ Public Class formHandleDB
             DataGridView1.Columns(7).HeaderText = "Note di Installazione"
             DataGridView1.Columns(8).HeaderText = "Serial Number"
 
-        ElseIf tabname = "TabArea" Then
+        ElseIf tabname = NTABAREA Then
             DataGridView1.Columns(1).HeaderText = "Nome Area"
             DataGridView1.Columns(2).HeaderText = "Codice Area"
             DataGridView1.Columns(3).HeaderText = "Password"
@@ -188,11 +188,11 @@ Public Class formHandleDB
         txtIdRecord.Text = myuint.ToString
 
         ' An empty (null) cell shows as empty text.
-        If tabSelect = "TabArea" Then
+        If tabSelect = NTABAREA Then
             txtIdSelect.Text = DataGridView1.Rows(myint).Cells(1).Value & ""
             txtCodSelect.Text = DataGridView1.Rows(myint).Cells(2).Value & ""
             txtNote.Text = DataGridView1.Rows(myint).Cells(12).Value & ""
-        ElseIf tabSelect = "TabRadio" Then
+        ElseIf tabSelect = NTABPAR Then
             txtIdSelect.Text = DataGridView1.Rows(myint).Cells(1).Value & ""
             txtCodSelect.Text = DataGridView1.Rows(myint).Cells(2).Value & ""
             txtNote.Text = DataGridView1.Rows(myint).Cells(7).Value & ""
@@ -248,10 +248,10 @@ Public Class formHandleDB
         ' These cases must follow the order of the items added in the constructor.
         Select Case myint
             Case 0
-                tabSelect = "TabArea"
+                tabSelect = NTABAREA
                 lblNomeIdent.Text = "Nome Area"
             Case 1
-                tabSelect = "TabRadio"
+                tabSelect = NTABPAR
                 lblNomeIdent.Text = "Ident"
             Case 2
 
@@ -273,11 +273,11 @@ Public Class formHandleDB
 
         ' The grid cell is updated before the database call. NoteArea and NoteDiInstallazione are
         ' the database columns behind grid cells 12 and 7.
-        If tabSelect = "TabArea" Then
+        If tabSelect = NTABAREA Then
             DataGridView1.Rows(i).Cells(12).Value = txtNote.Text
             ret = clsDB.UpdateColumn(connString, CULng(txtIdRecord.Text), tabSelect, "NoteArea", txtNote.Text)
 
-        ElseIf tabSelect = "TabRadio" Then
+        ElseIf tabSelect = NTABPAR Then
             DataGridView1.Rows(i).Cells(7).Value = txtNote.Text
             ret = clsDB.UpdateColumn(connString, CULng(txtIdRecord.Text), tabSelect, "NoteDiInstallazione", txtNote.Text)
 
@@ -300,7 +300,7 @@ Public Class formHandleDB
 
     Private Sub btnRdRecord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRdRecord.Click
         Dim ret As Boolean
-        If tabSelect = "TabArea" Then
+        If tabSelect = NTABAREA Then
 
             Dim v1 As String = ""
             Dim v2 As UInteger = 0
@@ -324,7 +324,7 @@ Public Class formHandleDB
 
             ' The form closes on both branches, so a single import ends the dialog.
             Me.Close()
-        ElseIf tabSelect = "TabRadio" Then
+        ElseIf tabSelect = NTABPAR Then
             Dim Parms As String = ""
             ' Radio parameters are looked up by the Ident shown in txtIdSelect, not by record ID.
             ' The event is raised only when the read succeeds.
