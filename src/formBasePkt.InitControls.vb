@@ -238,7 +238,7 @@ Partial Public Class formBasePkt
                     End If
 
 
-                    lv1 = 169400000
+                    lv1 = Range.BVHF169_min
 
                     For i = 0 To z - 1
                         ' Channels start one step above the base and never on it. With base
@@ -300,7 +300,7 @@ Partial Public Class formBasePkt
                     ' MHz.
                     z = 69
                     pass = 25000
-                    lv1 = 433050000
+                    lv1 = Range.BUHF433_min
 
                     For i = 0 To z - 1
                         ftx = lv1 + (pass * (i + 1))

@@ -134,7 +134,7 @@ Partial Public Class formBasePkt
             ' Indexes 1, 3 and 4 accept any frequency that parsed.
             Select Case Me.cbBanda.SelectedIndex
                 Case 0
-                    If v < 150000000 Or v > 174000000 Then
+                    If v < Range.VHFMIN Or v > Range.VHFMAX Then
                         MsgBox("Valori di frequenza fuori limite!", MsgBoxStyle.Exclamation, "Attenzione")
                         e.Cancel = True
                         CancelTab = True
@@ -149,7 +149,7 @@ Partial Public Class formBasePkt
                         txtFTX2.ForeColor = Me.defaultTextColor
                     End If
 
-                    If (v >= 169400000) And (v <= 169475000) Then
+                    If (v >= Range.BVHF169_min) And (v <= Range.BVHF169_max) Then
                         nr = MsgBox("E' stata impostata una frequenza" + _
                                             Chr(13) + Chr(10) + "appartenente ad una banda libera" + Chr(13) + Chr(10) + _
                                             "non in concessione. Verificare!", MsgBoxStyle.OkCancel, "Attenzione!")
@@ -162,7 +162,7 @@ Partial Public Class formBasePkt
 
 
                 Case 2
-                    If v < 430000000 Or v > 470000000 Then
+                    If v < Range.UHFMIN Or v > Range.UHFMAX Then
                         MsgBox("Valori di frequenza fuori limite!", MsgBoxStyle.Exclamation, "Attenzione")
                         e.Cancel = True
                         CancelTab = True
@@ -176,9 +176,9 @@ Partial Public Class formBasePkt
                     End If
 
 
-                    If (v >= 433050000) And (v <= 434790000) Or _
-                       (v >= 436006250) And (v <= 436093750) Or _
-                       (v >= 446006250) And (v <= 446093750) Then
+                    If (v >= Range.BUHF433_min) And (v <= Range.BUHF433_max) Or _
+                       (v >= Range.BUHF436_min) And (v <= Range.BUHF436_max) Or _
+                       (v >= Range.BUHF446_min) And (v <= Range.BUHF446_max) Then
                         nr = MsgBox("E' stata impostata una frequenza" + _
                                             Chr(13) + Chr(10) + "appartenente ad una banda libera" + Chr(13) + Chr(10) + _
                                             "non in concessione. Verificare!", MsgBoxStyle.OkCancel, "Attenzione!")
@@ -254,7 +254,7 @@ Partial Public Class formBasePkt
 
             Select Case Me.cbBanda.SelectedIndex
                 Case 0
-                    If v < 150000000 Or v > 174000000 Then
+                    If v < Range.VHFMIN Or v > Range.VHFMAX Then
                         MsgBox("Valori di frequenza fuori limite!", MsgBoxStyle.Exclamation, "Attenzione")
                         e.Cancel = True
                         CancelTab = True
@@ -267,7 +267,7 @@ Partial Public Class formBasePkt
                         txtFTX1.ForeColor = Me.defaultTextColor
                     End If
 
-                    If (v >= 169400000) And (v <= 169475000) Then
+                    If (v >= Range.BVHF169_min) And (v <= Range.BVHF169_max) Then
                         nr = MsgBox("E' stata impostata una frequenza" + _
                                             Chr(13) + Chr(10) + "appartenente ad una banda libera" + Chr(13) + Chr(10) + _
                                             "non in concessione. Verificare!", MsgBoxStyle.OkCancel, "Attenzione!")
@@ -278,7 +278,7 @@ Partial Public Class formBasePkt
 
 
                 Case 2
-                    If v < 430000000 Or v > 470000000 Then
+                    If v < Range.UHFMIN Or v > Range.UHFMAX Then
                         MsgBox("Valori di frequenza fuori limite!", MsgBoxStyle.Exclamation, "Attenzione")
                         e.Cancel = True
                         CancelTab = True
@@ -291,9 +291,9 @@ Partial Public Class formBasePkt
                         txtFTX1.ForeColor = Me.defaultTextColor
                     End If
 
-                    If (v >= 433050000) And (v <= 434790000) Or _
-                       (v >= 436006250) And (v <= 436093750) Or _
-                       (v >= 446006250) And (v <= 446093750) Then
+                    If (v >= Range.BUHF433_min) And (v <= Range.BUHF433_max) Or _
+                       (v >= Range.BUHF436_min) And (v <= Range.BUHF436_max) Or _
+                       (v >= Range.BUHF446_min) And (v <= Range.BUHF446_max) Then
                         nr = MsgBox("E' stata impostata una frequenza" + _
                                             Chr(13) + Chr(10) + "appartenente ad una banda libera" + Chr(13) + Chr(10) + _
                                             "non in concessione. Verificare!", MsgBoxStyle.OkCancel, "Attenzione!")
@@ -490,7 +490,7 @@ Partial Public Class formBasePkt
                         Me.lblWarnFreq.Text = Me.WarnVhfUhf
                         Dim str As String
 
-                        str = CStr(160500000)
+                        str = CStr(Range.BVHF_base)
                         Me.txtFTX1.Text = str.Substring(0, 3) + ","
                         str = str.Substring(3)
                         Me.txtFTX1.Text += str
@@ -504,7 +504,7 @@ Partial Public Class formBasePkt
                         Me.lblWarnFreq.Text = Me.WarnVhfUhf
                         Dim str As String
 
-                        str = CStr(460500000)
+                        str = CStr(Range.BUHF_base)
                         Me.txtFTX1.Text = str.Substring(0, 3) + ","
                         str = str.Substring(3)
                         Me.txtFTX1.Text += str
@@ -558,41 +558,41 @@ Partial Public Class formBasePkt
 
         Select Case Me.cbBanda.SelectedIndex
             Case 2
-                localPar.FREQUENZATX_CH1 = 460500000
+                localPar.FREQUENZATX_CH1 = Range.BUHF_base
                 ' The low byte of BANDA_DELTA1 is the band index, e.g. 258 And &HFF = 2.
                 ' GetArea_Event groups records by that byte.
                 localPar.BANDA_DELTA1 = 258
                 Me.rb125.Checked = True
                 Me.chkMulti.Visible = False
                 Me.gbCh869.Visible = False
-                localPar.FREQUENZATX_CH2 = 460500000
+                localPar.FREQUENZATX_CH2 = Range.BUHF_base
             Case 3
-                localPar.FREQUENZATX_CH1 = 433925000
+                localPar.FREQUENZATX_CH1 = Range.BUHF433_base
                 localPar.BANDA_DELTA1 = 259
                 Me.rb25.Checked = True
-                localPar.FREQUENZATX_CH2 = 460500000
+                localPar.FREQUENZATX_CH2 = Range.BUHF_base
             Case 4
-                localPar.FREQUENZATX_CH1 = 436006250
+                localPar.FREQUENZATX_CH1 = Range.BUHF436_base
                 localPar.BANDA_DELTA1 = 260
                 rb125.Checked = True
             Case 5
-                localPar.FREQUENZATX_CH1 = 869412500
+                localPar.FREQUENZATX_CH1 = Range.BUHF869_base
                 localPar.BANDA_DELTA1 = 261
                 rb125.Checked = True
                 localPar.PROTOCOLLO = 5
-                localPar.FREQUENZATX_CH2 = 460500000
+                localPar.FREQUENZATX_CH2 = Range.BUHF_base
             Case 0
-                localPar.FREQUENZATX_CH1 = 160500000
+                localPar.FREQUENZATX_CH1 = Range.BVHF_base
                 localPar.BANDA_DELTA1 = 256
                 Me.rb125.Checked = True
                 Me.chkMulti.Visible = False
                 Me.gbCh869.Visible = False
-                localPar.FREQUENZATX_CH2 = 160500000
+                localPar.FREQUENZATX_CH2 = Range.BVHF_base
             Case 1
-                localPar.FREQUENZATX_CH1 = 169412500
+                localPar.FREQUENZATX_CH1 = Range.BVHF169_base
                 localPar.BANDA_DELTA1 = 257
                 rb125.Checked = True
-                localPar.FREQUENZATX_CH2 = 160500000
+                localPar.FREQUENZATX_CH2 = Range.BVHF_base
         End Select
 
         fTX = localPar.FREQUENZATX_CH1.ToString()
