@@ -3,7 +3,6 @@ Imports System.Runtime.InteropServices
 Imports System.Globalization
 
 Partial Public Class formBasePkt
-    Inherits System.Windows.Forms.Form
 
     Public Sub GetArea_Event(ByVal areaName As String, ByVal areaCode As UInt32, ByVal areaPassword As String, ByVal bandName As String, ByVal bandIndex As Integer, ByVal txFrequency As String, ByVal channelStep As String, ByVal txSpeed As UInt32, ByVal useGeneric As Boolean, ByVal useSafe As Boolean, ByVal useSos As Boolean, areaNote As String) Handles evDB.evAreaAvailable
         Dim t As Boolean = True

@@ -1,5 +1,4 @@
 Partial Class formBasePkt
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
     Friend WithEvents tstComm As System.Windows.Forms.ToolStripDropDownButton

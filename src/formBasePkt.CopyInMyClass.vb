@@ -1,5 +1,4 @@
 Partial Public Class formBasePkt
-    Inherits System.Windows.Forms.Form
 
 #Region " Private Const "
 #End Region

@@ -3,7 +3,6 @@ Imports System.Threading
 Imports System.Data.OleDb
 
 Partial Public Class formBasePkt
-    Inherits System.Windows.Forms.Form
 
     'FIRMWARE SE PRESENTE
 

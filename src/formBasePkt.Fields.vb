@@ -7,7 +7,6 @@ Imports System.ComponentModel
 
 
 Partial Public Class formBasePkt
-    Inherits System.Windows.Forms.Form
 
     'Richiesto da Progettazione Windows Form
 

@@ -5,7 +5,6 @@ Imports System.Threading
 Imports System.Runtime.InteropServices
 
 Partial Public Class formBasePkt
-    Inherits System.Windows.Forms.Form
 
 #Region "Routin Generiche"
 

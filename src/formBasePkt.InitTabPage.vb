@@ -4,7 +4,6 @@ Imports System.IO.File
 Imports System.Runtime.InteropServices
 
 Partial Public Class formBasePkt
-    Inherits System.Windows.Forms.Form
 
 
 #Region "Variabili Classe"

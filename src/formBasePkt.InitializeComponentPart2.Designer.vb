@@ -1,5 +1,4 @@
 Partial Class formBasePkt
-    Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponentPart2()

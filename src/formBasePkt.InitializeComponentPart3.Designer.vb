@@ -5,7 +5,6 @@ Imports System
 Imports System.IO.Ports
 
 Partial Public Class formBasePkt
-    Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponentPart3()

@@ -1,5 +1,4 @@
 Partial Class formBasePkt
-    Inherits System.Windows.Forms.Form
 
     'NOTA: la procedura che segue è richiesta da Progettazione Windows Form
     'Può essere modificata in Progettazione Windows Form.  

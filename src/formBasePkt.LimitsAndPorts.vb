@@ -5,7 +5,6 @@ Imports System.IO.Ports
 
 
 Partial Public Class formBasePkt
-    Inherits System.Windows.Forms.Form
 
 
     ''' <summary>

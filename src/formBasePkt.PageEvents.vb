@@ -5,7 +5,6 @@ Imports System.Windows.Forms
 
 
 Partial Public Class formBasePkt
-    Inherits System.Windows.Forms.Form
 
 #Region "Page Command"
 
