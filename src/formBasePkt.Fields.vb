@@ -19,8 +19,7 @@ Partial Public Class formBasePkt
     Public myDEBUG As Boolean = False
     Public Product As Boolean = False
     ''' <summary>
-    ''' Initialising from the constant declared below is valid because a Const is resolved at
-    ''' compile time.
+    ''' Password is a Shared field, set before any instance exists.
     ''' </summary>
     Public UserName As String = Password
 
@@ -170,7 +169,7 @@ Partial Public Class formBasePkt
     ''' <summary>The block last sent, which a NACK sends again.</summary>
     Private sentBlock As Object = 0
     ''' <summary>
-    ''' The constant declared below is already resolved here, so this starts at 128.
+    ''' nBFLASH is a constant, already resolved here, so this starts at 128.
     ''' </summary>
     Private lastBlock As Integer = nBFLASH
     ''' <summary>
