@@ -14,9 +14,7 @@ Public Class clsGeneral
     ''' settings; DefaultBytesToString must use the same encoding to round-trip.
     ''' </summary>
     Public Sub DefaultStringToByte(ByRef mystr As String, ByRef mybuf() As Byte)
-        Dim myBuffer() As Byte
-        myBuffer = System.Text.Encoding.Default.GetBytes(mystr)
-        mybuf = myBuffer
+        mybuf = System.Text.Encoding.Default.GetBytes(mystr)
 
     End Sub
 
