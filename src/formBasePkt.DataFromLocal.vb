@@ -140,9 +140,8 @@ Partial Public Class formBasePkt
                                 Dim rc As Integer = MsgBox("SCRITTURA ESEGUITA!" & ChrW(13) & ChrW(10) & ChrW(13) & ChrW(10) & _
                                                            "Vuoi salvare i parametri nel database locale?", _
                                                            vbYesNo, "Info")
-                                ' 6 is the Yes answer of a vbYesNo box; any other answer skips the
-                                ' database save.
-                                If rc = 6 Then
+                                ' Any answer but Yes skips the database save.
+                                If rc = MsgBoxResult.Yes Then
                                     downloadedPar = changedPar 'salvo come downloaded
                                     'in tx inserisco EEPROM aggiornata (ma inalterata)
                                     Dim a As New ReadWriteData

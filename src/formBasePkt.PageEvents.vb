@@ -152,9 +152,9 @@ Partial Public Class formBasePkt
                         nr = MsgBox("E' stata impostata una frequenza" + _
                                             Chr(13) + Chr(10) + "appartenente ad una banda libera" + Chr(13) + Chr(10) + _
                                             "non in concessione. Verificare!", MsgBoxStyle.OkCancel, "Attenzione!")
-                        ' MsgBox returns 1 for OK. OK keeps the focus in the box for correction;
-                        ' Cancel accepts the free-band frequency.
-                        If nr = 1 Then
+                        ' OK keeps the focus in the box for correction; Cancel accepts the
+                        ' free-band frequency.
+                        If nr = MsgBoxResult.Ok Then
                             e.Cancel = True
                         End If
                     End If
@@ -181,7 +181,7 @@ Partial Public Class formBasePkt
                         nr = MsgBox("E' stata impostata una frequenza" + _
                                             Chr(13) + Chr(10) + "appartenente ad una banda libera" + Chr(13) + Chr(10) + _
                                             "non in concessione. Verificare!", MsgBoxStyle.OkCancel, "Attenzione!")
-                        If nr = 1 Then
+                        If nr = MsgBoxResult.Ok Then
                             e.Cancel = True
                         End If
                     End If
@@ -270,7 +270,7 @@ Partial Public Class formBasePkt
                         nr = MsgBox("E' stata impostata una frequenza" + _
                                             Chr(13) + Chr(10) + "appartenente ad una banda libera" + Chr(13) + Chr(10) + _
                                             "non in concessione. Verificare!", MsgBoxStyle.OkCancel, "Attenzione!")
-                        If nr = 1 Then
+                        If nr = MsgBoxResult.Ok Then
                             e.Cancel = True
                         End If
                     End If
@@ -296,7 +296,7 @@ Partial Public Class formBasePkt
                         nr = MsgBox("E' stata impostata una frequenza" + _
                                             Chr(13) + Chr(10) + "appartenente ad una banda libera" + Chr(13) + Chr(10) + _
                                             "non in concessione. Verificare!", MsgBoxStyle.OkCancel, "Attenzione!")
-                        If nr = 1 Then
+                        If nr = MsgBoxResult.Ok Then
                             e.Cancel = True
                         End If
                     End If
