@@ -221,7 +221,7 @@ Partial Public Class formBasePkt
                     ' A short buffer still ends the read and sets connected, without touching
                     ' ReadOK or the fields.
                     If buf.Length >= LngMsg.lPar Then
-                        Dim Owner As Boolean = False
+                        Dim parCopied As Boolean = False
                         Dim Firm() As Byte
                         ' ReDim Firm(50) gives 51 bytes, but only 35 are filled, from buf(4) to
                         ' buf(38). The rest stay zero, so every Substring below must end before
@@ -229,8 +229,8 @@ Partial Public Class formBasePkt
                         ReDim Firm(50)
                         Me.PocketNew = False
                         ' Only when byte 4 matches is the block searched for "FIRMA". A match here
-                        ' without "FIRMA" leaves Owner False, skips the parameter copy and takes
-                        ' the incomplete-parameters path.
+                        ' without "FIRMA" leaves parCopied False, skips the parameter copy and
+                        ' takes the incomplete-parameters path.
                         If buf(4) = 70 Then ' FIRMA PRESENTE
                             Array.Copy(buf, 4, Firm, 0, 35)
                             Dim strFirma As String = System.Text.Encoding.UTF8.GetString(Firm)
@@ -254,15 +254,15 @@ Partial Public Class formBasePkt
                                 ' With a signature the parameter block starts at offset 40, after
                                 ' the 35-byte signature at offset 4. Without one it starts at
                                 ' offset 4.
-                                Owner = CopyInMyClass(buf, downloadedPar, 40)
+                                parCopied = CopyInMyClass(buf, downloadedPar, 40)
                                 PocketNew = True
                             End If
                         Else ' FIRMA ASSENTE
-                            Owner = CopyInMyClass(buf, downloadedPar, 4)
+                            parCopied = CopyInMyClass(buf, downloadedPar, 4)
                         End If
 
                         ReadOK = True
-                        If Owner Then
+                        If parCopied Then
                             WrWarn("Lettura completata correttamente!" & ChrW(13) & ChrW(10) & _
                                    "E' POSSIBILE IMPOSTARE NUOVI PARAMETRI OPERATIVI")
                             InitTabPage(downloadedPar)
