@@ -5,8 +5,8 @@ Imports System.Globalization
 Partial Public Class formBasePkt
 
     Public Sub GetArea_Event(ByVal areaName As String, ByVal areaCode As UInt32, ByVal areaPassword As String, ByVal bandName As String, ByVal bandIndex As Integer, ByVal txFrequency As String, ByVal channelStep As String, ByVal txSpeed As UInt32, ByVal useGeneric As Boolean, ByVal useSafe As Boolean, ByVal useSos As Boolean, areaNote As String) Handles evDB.evAreaAvailable
-        Dim t As Boolean = True
-        Dim ch As Boolean = False
+        Dim sameBand As Boolean = True
+        Dim otherPartition As Boolean = False
 
         ' Makes the CheckedChanged handlers exit early while the controls are filled from the area
         ' record.
@@ -15,20 +15,20 @@ Partial Public Class formBasePkt
             ' Indices 0-1 and 2-4 form two band groups, and 5 stands alone. A band outside the
             ' current group blocks the load, while a different index inside the same group only
             ' warns.
-            Case 0, 1 : If (bandIndex <> 0) And (bandIndex <> 1) Then t = False
-                If cbBanda.SelectedIndex <> bandIndex Then ch = True
+            Case 0, 1 : If (bandIndex <> 0) And (bandIndex <> 1) Then sameBand = False
+                If cbBanda.SelectedIndex <> bandIndex Then otherPartition = True
 
-            Case 2, 3, 4 : If (bandIndex <> 2) And (bandIndex <> 3) And (bandIndex <> 4) Then t = False
-                If cbBanda.SelectedIndex <> bandIndex Then ch = True
+            Case 2, 3, 4 : If (bandIndex <> 2) And (bandIndex <> 3) And (bandIndex <> 4) Then sameBand = False
+                If cbBanda.SelectedIndex <> bandIndex Then otherPartition = True
 
-            Case 5 : If bandIndex <> 5 Then t = False
+            Case 5 : If bandIndex <> 5 Then sameBand = False
 
             ' When the current selection matches no group (for example, nothing selected yet), the
             ' area's band is taken as it is, without checks.
             Case Else : cbBanda.SelectedIndex = bandIndex
         End Select
 
-        If Not t Then
+        If Not sameBand Then
             MsgBox("La banda radio del pocket è diversa dalla banda" & vbCrLf & _
                   "memorizzata negli attributi dell'area appena selezionata." & vbCrLf & _
                   "Per proseguire occorre cambiare le impostazioni!", MsgBoxStyle.OkOnly, "Attenzione")
@@ -36,7 +36,7 @@ Partial Public Class formBasePkt
             Exit Sub
         End If
 
-        If ch Then
+        If otherPartition Then
             MsgBox("Pocket ed area selezionata hanno la stessa banda" & vbCrLf & _
                    "radio ma utilizzano partizioni diverse." & vbCrLf & _
                    "Controllare che le impostazioni corrispondano" & vbCrLf & _
