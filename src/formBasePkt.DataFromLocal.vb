@@ -163,25 +163,25 @@ Partial Public Class formBasePkt
                                             If myCodeArea.Invoke <> "" Then
                                                 area = myCodeArea.Invoke
                                             End If
-                                            Dim amin As String = " "
-                                            ' amin is "-" when the area box is empty, otherwise a
+                                            Dim areaName As String = " "
+                                            ' areaName is "-" when the area box is empty, otherwise a
                                             ' single space.
-                                            If txtArea.Text = "" Then amin = "-"
+                                            If txtArea.Text = "" Then areaName = "-"
 
                                             ' Empty text keeps 0. Non-numeric text throws here, as
                                             ' does a non-numeric code area above. The outer Catch
                                             ' then resets caseStatusIO and skips writeDone and
                                             ' EnableUpload.
-                                            Dim scaling As Single = 0
-                                            If txtFTX1.Text <> "" Then scaling = CSng(txtFTX1.Text)
+                                            Dim frequency As Single = 0
+                                            If txtFTX1.Text <> "" Then frequency = CSng(txtFTX1.Text)
                                             Dim sernum As Integer = 0
                                             If txtSerialProduct.Text <> "" Then sernum = CInt(txtSerialProduct.Text)
                                             ' r chooses between updating the record found by Ident
                                             ' and inserting a new one.
                                             If r Then
-                                                cnt2.UpdateRecordPar(connstr, primarykey, nametab, myId.Invoke, myCode.Invoke, amin, area, scaling, parstring, myNote.Invoke, sernum)
+                                                cnt2.UpdateRecordPar(connstr, primarykey, nametab, myId.Invoke, myCode.Invoke, areaName, area, frequency, parstring, myNote.Invoke, sernum)
                                             Else
-                                                cnt2.InsertNewRecord(connstr, nametab, myId.Invoke, myCode.Invoke, amin, area, scaling, parstring, myNote.Invoke, sernum)
+                                                cnt2.InsertNewRecord(connstr, nametab, myId.Invoke, myCode.Invoke, areaName, area, frequency, parstring, myNote.Invoke, sernum)
                                             End If
 
                                         End If
