@@ -200,7 +200,7 @@ Partial Public Class formBasePkt
                     txtFTX1.ReadOnly = False
                     txtFTX2.ReadOnly = False
                     rb125.Checked = True
-                    txtDevia.Text = 1700
+                    txtDevia.Text = Devia.DV_125
                     lblInfoChan.Visible = True
                     lblScelta.ForeColor = Color.Gray
                     lblFreq.ForeColor = Color.MidnightBlue
@@ -214,26 +214,26 @@ Partial Public Class formBasePkt
                         ' 50000 only one channel fits.
                         z = 12
                         pass = 6250
-                        txtDevia.Text = 850
+                        txtDevia.Text = Devia.DV_625
                     End If
 
                     If rb125.Checked Then
                         z = 6
                         pass = 12500
-                        txtDevia.Text = 1700
+                        txtDevia.Text = Devia.DV_125
                     End If
 
                     If rb25.Checked Then
                         z = 3
                         pass = 25000
-                        txtDevia.Text = 3400
+                        txtDevia.Text = Devia.DV_25
                     End If
 
 
                     If rb50.Checked Then
                         z = 1
                         pass = 50000
-                        txtDevia.Text = 6800
+                        txtDevia.Text = Devia.DV_50
                     End If
 
 
@@ -337,7 +337,7 @@ Partial Public Class formBasePkt
 
                 Case 4 'pkt128
                     rb125.Checked = True
-                    txtDevia.Text = 1700
+                    txtDevia.Text = Devia.DV_125
                     ' 8 channels of 12500 Hz from 435993750 run from 436,006250 to 436,093750 MHz.
                     z = 8
                     pass = 12500
@@ -382,25 +382,25 @@ Partial Public Class formBasePkt
                         ' 20 x 12500, 10 x 25000 or 5 x 50000.
                         z = 40
                         pass = 6250
-                        txtDevia.Text = 850
+                        txtDevia.Text = Devia.DV_625
                     End If
 
                     If rb125.Checked Then
                         z = 20
                         pass = 12500
-                        txtDevia.Text = 1700
+                        txtDevia.Text = Devia.DV_125
                     End If
 
                     If rb25.Checked Then
                         z = 10
                         pass = 25000
-                        txtDevia.Text = 3400
+                        txtDevia.Text = Devia.DV_25
                     End If
 
                     If rb50.Checked Then
                         z = 5
                         pass = 50000
-                        txtDevia.Text = 6800
+                        txtDevia.Text = Devia.DV_50
                     End If
 
                     lv1 = 869400000
