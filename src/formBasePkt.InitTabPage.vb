@@ -182,7 +182,7 @@ Partial Public Class formBasePkt
                     If (.BANDA_DELTA1 And &HFF00) = myGlobal.Banda.D125KHz Then
                         rb125.Checked = True
                     End If
-                    If (.BANDA_DELTA1 And &HFF00) = myGlobal.Banda.BVHF Then
+                    If (.BANDA_DELTA1 And &HFF00) = myGlobal.Banda.D625KHz Then
                         rb625.Checked = True
                     End If
                     If (.BANDA_DELTA1 And &HFF00) = myGlobal.Banda.D50KHz Then

@@ -578,7 +578,7 @@ Partial Public Class formBasePkt
                 localPar.FREQUENZATX_CH1 = Range.BUHF869_base
                 localPar.BANDA_DELTA1 = 261
                 rb125.Checked = True
-                localPar.PROTOCOLLO = 5
+                localPar.PROTOCOLLO = myGlobal.Proto.EosxPP
                 localPar.FREQUENZATX_CH2 = Range.BUHF_base
             Case 0
                 localPar.FREQUENZATX_CH1 = Range.BVHF_base
