@@ -333,11 +333,11 @@ Partial Public Class formBasePkt
                         End If
                         'Normalita
                         If Me.chkFlickNormal.Checked Then
-                            Position = (Position Or 8192)
+                            Position = (Position Or myGlobal.mkBitMapFlag1.mkLedOnNormalita)
                         End If
                         'Preallarme
                         If Me.chkLampOn.Checked Then
-                            Position = (Position Or 4096)
+                            Position = (Position Or myGlobal.mkBitMapFlag1.mkLedOnPreallarme)
                         End If
 
                     End If
