@@ -4,14 +4,6 @@ Imports System.Data.OleDb
 
 Partial Public Class formBasePkt
 
-    'FIRMWARE SE PRESENTE
-
-    'strutture entrambi i casi
-
-    'FLAGS
-
-    'Boot loecal handles
-
 #Region "evento Da ComPort"
     'routine chiamate sulla ricezione sulla SerialPortLocal
     Private Sub DataFromLocal(ByVal action As myGlobal.ActionCOM, ByVal buf() As Byte, ByVal firstchar As Boolean, ByVal addtime As Boolean, ByVal msgrcv As Boolean)

@@ -14,13 +14,6 @@ Partial Public Class formBasePkt
 
 
 
-    'Form Schema
-    'Form monitor
-    'Form set com port
-    'Form DB
-    'Form Area
-
-
     Private Sub MemoLimit()
         ' Indexes start at 1 and slot 0 is never filled here, so a Tag of 0 marks a field with no
         ' range entry.
